@@ -1,0 +1,510 @@
+Imports System.IO
+Imports System.Data.SqlServerCe
+Imports System.Deployment.Application
+
+
+Partial Public Class MainMenu
+    Inherits WorkTemplate
+    ''' <summary>
+    ''' Builds temp_table from the file described by FileInfo, mapping the chosen date, time,
+    ''' spatial unit and count columns into a fixed column order. When limitDisplay is "Yes", the
+    ''' result goes to the preview grid, otherwise to the import grid. In both cases parseTable
+    ''' keeps the result.
+    ''' </summary>
+    Sub DisplayParseLines(ByVal aFileName, ByVal delimVal, ByVal limitDisplay)
+        Dim lineCount As Integer = 0
+        Dim readline As String()
+        Dim fileLine As String
+        Dim rowIndex As Integer = 0
+        Dim rowLimit As Integer
+        Dim headerField As String = Nothing
+        Dim parser As FileIO.TextFieldParser
+        Dim charAlpha As String = "yes"
+        Dim temp_table As New DataTable
+
+        ' rowLimit counts lines read, not rows added. In the text branches the header line and
+        ' malformed lines use up part of the limit. In the Excel branch it is the last sheet row
+        ' read.
+        rowLimit = FileInfo.RowCount
+
+        If limitDisplay = "Yes" Then
+            ' The preview limit of 5 includes the header line. With Header = "Yes", at most 4 data
+            ' rows are shown.
+            rowLimit = 5
+        End If
+        'analyze which columns should ultimately contain the date, time, facility, and count
+        If FileInfo.Delimiter.Contains("Comma") Then
+            ' Comma files are opened through ParseFile with aFileName and delimVal. The tab branch
+            ' below opens FileInfo.FullFileName instead.
+            parser = ParseFile(aFileName, delimVal, True)
+            ' Date is always the first column. Time, Spatial Unit and Count follow in that fixed
+            ' order, each only when its position is neither "0" nor "none". The seven nested tests
+            ' cover all eight combinations.
+            If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" And FileInfo.FacilityPosition <> "0" And FileInfo.FacilityPosition <> "none" And FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
+                temp_table.Columns.Add("Date", GetType(String))
+                temp_table.Columns.Add("Time", GetType(String))
+                temp_table.Columns.Add("Spatial Unit", GetType(String))
+                temp_table.Columns.Add("Count", GetType(String))
+            Else
+                If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" And FileInfo.FacilityPosition <> "0" And FileInfo.FacilityPosition <> "none" Then
+                    temp_table.Columns.Add("Date", GetType(String))
+                    temp_table.Columns.Add("Time", GetType(String))
+                    temp_table.Columns.Add("Spatial Unit", GetType(String))
+                Else
+                    If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" And FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
+                        temp_table.Columns.Add("Date", GetType(String))
+                        temp_table.Columns.Add("Time", GetType(String))
+                        temp_table.Columns.Add("Count", GetType(String))
+                    Else
+                        If FileInfo.FacilityPosition <> "0" And FileInfo.FacilityPosition <> "none" And FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
+                            temp_table.Columns.Add("Date", GetType(String))
+                            temp_table.Columns.Add("Spatial Unit", GetType(String))
+                            temp_table.Columns.Add("Count", GetType(String))
+                        Else
+                            If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" Then
+                                temp_table.Columns.Add("Date", GetType(String))
+                                temp_table.Columns.Add("Time", GetType(String))
+                            Else
+                                If FileInfo.FacilityPosition <> "0" And FileInfo.FacilityPosition <> "none" Then
+                                    temp_table.Columns.Add("Date", GetType(String))
+                                    temp_table.Columns.Add("Spatial Unit", GetType(String))
+                                Else
+                                    If FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
+                                        temp_table.Columns.Add("Date", GetType(String))
+                                        temp_table.Columns.Add("Count", GetType(String))
+                                    Else
+                                        temp_table.Columns.Add("Date", GetType(String))
+                                    End If
+                                End If
+                            End If
+                        End If
+                    End If
+                End If
+            End If
+
+            While Not parser.EndOfData
+                Try 'place values from columns into appropriate spots in the temp_table
+                    readline = parser.ReadFields()
+                    ' Field positions in FileInfo are 1-based, so counting starts at 1.
+                    Dim counter As Integer = 1
+                    Dim dateCellVal As String = Nothing
+                    Dim timeCellVal As String = Nothing
+                    Dim facCellVal As String = Nothing
+                    Dim countCellVal As String = Nothing
+                    ' Lines past rowLimit are still read until EndOfData but are not added. The
+                    ' whole file is therefore parsed even for a 5-row preview.
+                    If rowIndex < rowLimit Then
+                        For Each cellVal In readline
+                            If (rowIndex = 0 And FileInfo.Header = "Yes") Then
+                                ' headerField starts as Nothing, and VB compares Nothing equal to
+                                ' "". So the first field is appended without a leading comma, and
+                                ' later fields are joined with ",".
+                                If headerField <> "" Then
+                                    headerField = headerField + "," + cellVal
+                                Else
+                                    headerField = headerField + cellVal
+                                End If
+                            Else
+                                ' Positions are 1-based strings compared exactly, so "01" or " 1"
+                                ' never matches. Because this is an ElseIf chain, two roles set to
+                                ' the same column give the value only to the first of Date, Time,
+                                ' Facility and Count. The others stay Nothing.
+                                If String.Equals(counter.ToString, FileInfo.DatePosition) Then
+                                    dateCellVal = cellVal
+                                ElseIf String.Equals(counter.ToString, FileInfo.TimePosition) Then
+                                    timeCellVal = cellVal
+                                ElseIf String.Equals(counter.ToString, FileInfo.FacilityPosition) Then
+                                    facCellVal = cellVal
+                                ElseIf String.Equals(counter.ToString, FileInfo.CountPosition) Then
+                                    countCellVal = cellVal
+                                End If
+                            End If
+                            counter = counter + 1
+                        Next
+
+                        ' The header line only feeds headerField and never becomes a table row.
+                        If rowIndex = 0 And FileInfo.Header = "Yes" Then
+                            ' do nothing
+                        Else
+                            ' This must test the same conditions in the same order as the column
+                            ' layout above. Otherwise Rows.Add receives a different number of
+                            ' values than the table has columns.
+                            If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" And FileInfo.FacilityPosition <> "0" And FileInfo.FacilityPosition <> "none" And FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
+                                temp_table.Rows.Add(dateCellVal, timeCellVal, facCellVal, countCellVal)
+                            Else
+                                If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" And FileInfo.FacilityPosition <> "0" And FileInfo.FacilityPosition <> "none" Then
+                                    temp_table.Rows.Add(dateCellVal, timeCellVal, facCellVal)
+                                Else
+                                    If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" And FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
+                                        temp_table.Rows.Add(dateCellVal, timeCellVal, countCellVal)
+                                    Else
+                                        If FileInfo.FacilityPosition <> "0" And FileInfo.FacilityPosition <> "none" And FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
+                                            temp_table.Rows.Add(dateCellVal, facCellVal, countCellVal)
+                                        Else
+                                            If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" Then
+                                                temp_table.Rows.Add(dateCellVal, timeCellVal)
+                                            Else
+                                                If FileInfo.FacilityPosition <> "0" And FileInfo.FacilityPosition <> "none" Then
+                                                    temp_table.Rows.Add(dateCellVal, facCellVal)
+                                                Else
+                                                    If FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
+                                                        temp_table.Rows.Add(dateCellVal, countCellVal)
+                                                    Else
+                                                        temp_table.Rows.Add(dateCellVal)
+                                                    End If
+                                                End If
+
+                                            End If
+                                        End If
+                                    End If
+                                End If
+                            End If
+                        End If
+                    End If
+                Catch ex As FileIO.MalformedLineException
+                    ' Only the line number and the first 40 characters of the bad line are logged,
+                    ' and reading continues. rowIndex still advances below, so a malformed line
+                    ' counts against the row limit. If the header line itself is malformed, the
+                    ' next line is treated as data.
+                    errsTable.Rows.Add(parser.ErrorLineNumber, "Malformed line:" + Strings.Left(parser.ErrorLine, 40) + "... ")
+                Catch ex As Exception
+                    ' Any other failure stops the whole load and is rethrown with the original
+                    ' message attached.
+                    Throw New System.ApplicationException("Error in file parsing: " + ex.Message)
+                End Try
+                rowIndex = rowIndex + 1
+                lineCount = lineCount + 1
+            End While
+            parser = Nothing
+        Else
+            If FileInfo.Delimiter.Contains("Tab") Then
+                Using tabParser As New FileIO.TextFieldParser(FileInfo.FullFileName)
+                    ' Apart from the delimiter and the file name, this branch applies the same
+                    ' mapping, header and limit rules as the comma branch.
+                    tabParser.Delimiters = New String() {vbTab}
+                    If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" And FileInfo.FacilityPosition <> "0" And FileInfo.FacilityPosition <> "none" And FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
+                        temp_table.Columns.Add("Date", GetType(String))
+                        temp_table.Columns.Add("Time", GetType(String))
+                        temp_table.Columns.Add("Spatial Unit", GetType(String))
+                        temp_table.Columns.Add("Count", GetType(String))
+                    Else
+                        If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" And FileInfo.FacilityPosition <> "0" And FileInfo.FacilityPosition <> "none" Then
+                            temp_table.Columns.Add("Date", GetType(String))
+                            temp_table.Columns.Add("Time", GetType(String))
+                            temp_table.Columns.Add("Spatial Unit", GetType(String))
+                        Else
+                            If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" And FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
+                                temp_table.Columns.Add("Date", GetType(String))
+                                temp_table.Columns.Add("Time", GetType(String))
+                                temp_table.Columns.Add("Count", GetType(String))
+                            Else
+                                If FileInfo.FacilityPosition <> "0" And FileInfo.FacilityPosition <> "none" And FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
+                                    temp_table.Columns.Add("Date", GetType(String))
+                                    temp_table.Columns.Add("Spatial Unit", GetType(String))
+                                    temp_table.Columns.Add("Count", GetType(String))
+                                Else
+                                    If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" Then
+                                        temp_table.Columns.Add("Date", GetType(String))
+                                        temp_table.Columns.Add("Time", GetType(String))
+                                    Else
+                                        If FileInfo.FacilityPosition <> "0" And FileInfo.FacilityPosition <> "none" Then
+                                            temp_table.Columns.Add("Date", GetType(String))
+                                            temp_table.Columns.Add("Spatial Unit", GetType(String))
+                                        Else
+                                            If FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
+                                                temp_table.Columns.Add("Date", GetType(String))
+                                                temp_table.Columns.Add("Count", GetType(String))
+                                            Else
+                                                temp_table.Columns.Add("Date", GetType(String))
+                                            End If
+                                        End If
+
+                                    End If
+                                End If
+                            End If
+                        End If
+                    End If
+                    While Not tabParser.EndOfData
+                        Try
+                            readline = tabParser.ReadFields()
+                            Dim dateCellVal As String = Nothing
+                            Dim cellIndex As Integer = 1
+                            Dim dateVal As String = Nothing
+                            Dim timeVal As String = Nothing
+                            Dim facVal As String = Nothing
+                            Dim countVal As String = Nothing
+                            If rowIndex < rowLimit Then
+                                ' dateCellVal holds every field in turn here, not just the date.
+                                ' The role is chosen by cellIndex.
+                                For Each dateCellVal In readline
+                                    If (rowIndex = 0 And FileInfo.Header = "Yes") Then
+                                        If headerField <> "" Then
+                                            headerField = headerField + "," + dateCellVal
+                                        Else
+                                            headerField = headerField + dateCellVal
+                                        End If
+                                    Else
+                                        If String.Equals(cellIndex.ToString, FileInfo.DatePosition) Then
+                                            dateVal = dateCellVal.ToString
+                                        ElseIf String.Equals(cellIndex.ToString, FileInfo.TimePosition) Then
+                                            timeVal = dateCellVal.ToString
+                                        ElseIf String.Equals(cellIndex.ToString, FileInfo.FacilityPosition) Then
+                                            facVal = dateCellVal.ToString
+                                        ElseIf String.Equals(cellIndex.ToString, FileInfo.CountPosition) Then
+                                            countVal = dateCellVal.ToString
+                                        End If
+                                    End If
+                                    cellIndex = cellIndex + 1
+                                Next
+
+                                If rowIndex = 0 And FileInfo.Header = "Yes" Then
+                                    'do nothing
+                                Else
+                                    If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" And FileInfo.FacilityPosition <> "0" And FileInfo.FacilityPosition <> "none" And FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
+                                        temp_table.Rows.Add(dateVal, timeVal, facVal, countVal)
+                                    Else
+                                        If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" And FileInfo.FacilityPosition <> "0" And FileInfo.FacilityPosition <> "none" Then
+                                            temp_table.Rows.Add(dateVal, timeVal, facVal)
+                                        Else
+                                            If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" And FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
+                                                temp_table.Rows.Add(dateVal, timeVal, countVal)
+                                            Else
+                                                If FileInfo.FacilityPosition <> "0" And FileInfo.FacilityPosition <> "none" And FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
+                                                    temp_table.Rows.Add(dateVal, facVal, countVal)
+                                                Else
+                                                    If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" Then
+                                                        temp_table.Rows.Add(dateVal, timeVal)
+                                                    Else
+                                                        If FileInfo.FacilityPosition <> "0" And FileInfo.FacilityPosition <> "none" Then
+                                                            temp_table.Rows.Add(dateVal, facVal)
+                                                        Else
+                                                            If FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
+                                                                temp_table.Rows.Add(dateVal, countVal)
+                                                            Else
+                                                                temp_table.Rows.Add(dateVal)
+                                                            End If
+                                                        End If
+                                                    End If
+                                                End If
+                                            End If
+                                        End If
+                                    End If
+                                End If
+                            End If
+                        Catch ex As FileIO.MalformedLineException
+                            ' Same logging as the comma branch: line number plus the first 40
+                            ' characters, then reading continues.
+                            errsTable.Rows.Add(tabParser.ErrorLineNumber, "Malformed line:" + Strings.Left(tabParser.ErrorLine, 40) + "... ")
+                        Catch ex As Exception
+                            Throw New System.ApplicationException("Error in file parsing: " + ex.Message)
+                        End Try
+                        rowIndex = rowIndex + 1
+                        lineCount = lineCount + 1
+                    End While
+                    tabParser.Close()
+                End Using
+            Else
+                ' Only the first line of the file is read. Each tab-separated field on it becomes
+                ' its own row in a single Date column. The header setting, the row limit and the
+                ' column positions are not applied here.
+                If FileInfo.Delimiter.Contains("Single") Then
+                    Dim objreader As New System.IO.StreamReader(FileInfo.FullFileName)
+                    fileLine = objreader.ReadLine
+                    temp_table.Columns.Add("Date", GetType(String))
+                    ' vbTab is a one-character string, so the split is on tab characters.
+                    For Each ColumnHead In fileLine.Split(vbTab)
+                        temp_table.Rows.Add(ColumnHead.ToString)
+                    Next
+
+                    objreader.Close()
+                Else
+                    If FileInfo.Delimiter.Contains("Excel") Then
+                        Dim oExcel As Object
+                        Dim oBook As Object 'really excel interop workbook
+                        Dim oSheet As Object 'really excel interop sheet
+                        Dim recCount As Integer
+                        Dim dateVal As String
+                        Dim timeVal As String
+                        Dim facVal As String
+                        Dim countVal As String
+
+                        ' Excel is late bound through COM. Calls on these Object variables are
+                        ' resolved at run time, and Excel must be installed for CreateObject to
+                        ' succeed.
+                        oExcel = CreateObject("Excel.Application")
+                        oBook = oExcel.Workbooks.Open(aFileName)
+                        ' Only the first worksheet is read. Worksheet indexes start at 1.
+                        oSheet = oBook.Worksheets(1)
+
+                        If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" And FileInfo.FacilityPosition <> "0" And FileInfo.FacilityPosition <> "none" And FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
+                            temp_table.Columns.Add("Date", GetType(String))
+                            temp_table.Columns.Add("Time", GetType(String))
+                            temp_table.Columns.Add("Spatial Unit", GetType(String))
+                            temp_table.Columns.Add("Count", GetType(String))
+                        Else
+                            If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" And FileInfo.FacilityPosition <> "0" And FileInfo.FacilityPosition <> "none" Then
+                                temp_table.Columns.Add("Date", GetType(String))
+                                temp_table.Columns.Add("Time", GetType(String))
+                                temp_table.Columns.Add("Spatial Unit", GetType(String))
+                            Else
+                                If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" And FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
+                                    temp_table.Columns.Add("Date", GetType(String))
+                                    temp_table.Columns.Add("Time", GetType(String))
+                                    temp_table.Columns.Add("Count", GetType(String))
+                                Else
+                                    If FileInfo.FacilityPosition <> "0" And FileInfo.FacilityPosition <> "none" And FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
+                                        temp_table.Columns.Add("Date", GetType(String))
+                                        temp_table.Columns.Add("Spatial Unit", GetType(String))
+                                        temp_table.Columns.Add("Count", GetType(String))
+                                    Else
+                                        If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" Then
+                                            temp_table.Columns.Add("Date", GetType(String))
+                                            temp_table.Columns.Add("Time", GetType(String))
+                                        Else
+                                            If FileInfo.FacilityPosition <> "0" And FileInfo.FacilityPosition <> "none" Then
+                                                temp_table.Columns.Add("Date", GetType(String))
+                                                temp_table.Columns.Add("Spatial Unit", GetType(String))
+                                            Else
+                                                If FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
+                                                    temp_table.Columns.Add("Date", GetType(String))
+                                                    temp_table.Columns.Add("Count", GetType(String))
+                                                Else
+                                                    temp_table.Columns.Add("Date", GetType(String))
+                                                End If
+                                            End If
+
+                                        End If
+                                    End If
+                                End If
+                            End If
+                        End If
+                        ' These are cleared once, before the row loop, not per row. An empty cell
+                        ' therefore leaves the value from the row above in that field.
+                        dateVal = Nothing
+                        timeVal = Nothing
+                        facVal = Nothing
+                        countVal = Nothing
+                        recCount = 1
+                        Dim colCount As Integer = 1
+                        ' Sheet rows and columns are 1-based. With a header, row 1 is the header,
+                        ' so data starts at row 2. The column count comes from
+                        ' FileInfo.ColumnCount, not from the sheet's used range.
+                        For recCount = 1 To rowLimit
+                            For colCount = 1 To FileInfo.ColumnCount
+                                'if there are no characters in the dataset
+                                If (recCount = 1 And FileInfo.Header = "Yes") Then
+                                    If headerField <> "" Then
+                                        headerField = headerField + "," + oSheet.Cells(recCount, colCount).Value.ToString
+                                    Else
+                                        headerField = headerField + oSheet.Cells(recCount, colCount).Value.ToString
+                                    End If
+                                Else
+                                    ' charAlpha is overwritten by every cell in the row, so only
+                                    ' the last column (ColumnCount) decides whether the row is
+                                    ' kept. With 4 columns, a row whose column 4 is empty is
+                                    ' dropped even if columns 1 to 3 are filled. A row with an
+                                    ' empty column 2 but a filled column 4 is added.
+                                    If oSheet.Cells(recCount, colCount).Value Is Nothing Then
+                                        charAlpha = "no"
+                                    Else
+                                        If String.Equals(colCount.ToString, FileInfo.DatePosition) Then
+                                            ' The cell value is converted to String on assignment.
+                                            ' A date cell therefore becomes text in the current
+                                            ' culture's format.
+                                            dateVal = oSheet.Cells(recCount, colCount).Value
+                                        ElseIf String.Equals(colCount.ToString, FileInfo.TimePosition) Then
+                                            Try
+                                                ' Excel stores a time of day as a fraction of a day,
+                                                ' so 0.75 becomes "18:00:00" and 1.25 becomes
+                                                ' "1.06:00:00". A value that cannot be taken as a
+                                                ' number of days, such as text, falls back to the
+                                                ' cell's own string.
+                                                Dim timeValue As TimeSpan = TimeSpan.FromDays(oSheet.Cells(recCount, colCount).Value)
+                                                timeVal = timeValue.ToString
+                                            Catch ex As Exception
+                                                timeVal = oSheet.Cells(recCount, colCount).Value.ToString
+                                            End Try
+                                        ElseIf String.Equals(colCount.ToString, FileInfo.FacilityPosition) Then
+                                            facVal = oSheet.Cells(recCount, colCount).Value
+                                        ElseIf String.Equals(colCount.ToString, FileInfo.CountPosition) Then
+                                            countVal = oSheet.Cells(recCount, colCount).Value
+                                        End If
+                                        ' A filled cell resets the flag, so one empty cell earlier
+                                        ' in the row does not cause the row to be skipped.
+                                        charAlpha = "yes"
+                                    End If
+                                End If
+                            Next
+                            If (recCount = 1 And FileInfo.Header = "Yes") Then
+                                ' do nothing
+                            Else
+                                ' Rows whose last column is empty are left out. Their values still
+                                ' stay in dateVal and the other fields for the next row.
+                                If charAlpha <> "no" Then
+                                    If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" And FileInfo.FacilityPosition <> "0" And FileInfo.FacilityPosition <> "none" And FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
+                                        temp_table.Rows.Add(dateVal, timeVal, facVal, countVal)
+                                    Else
+                                        If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" And FileInfo.FacilityPosition <> "0" And FileInfo.FacilityPosition <> "none" Then
+                                            temp_table.Rows.Add(dateVal, timeVal, facVal)
+                                        Else
+                                            If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" And FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
+                                                temp_table.Rows.Add(dateVal, timeVal, countVal)
+                                            Else
+                                                If FileInfo.FacilityPosition <> "0" And FileInfo.FacilityPosition <> "none" And FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
+                                                    temp_table.Rows.Add(dateVal, facVal, countVal)
+                                                Else
+                                                    If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" Then
+                                                        temp_table.Rows.Add(dateVal, timeVal)
+                                                    Else
+                                                        If FileInfo.FacilityPosition <> "0" And FileInfo.FacilityPosition <> "none" Then
+                                                            temp_table.Rows.Add(dateVal, facVal)
+                                                        Else
+                                                            If FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
+                                                                temp_table.Rows.Add(dateVal, countVal)
+                                                            Else
+                                                                temp_table.Rows.Add(dateVal)
+                                                            End If
+                                                        End If
+                                                    End If
+                                                End If
+                                            End If
+                                        End If
+                                    End If
+                                End If
+                            End If
+                        Next
+                        ' The workbook is closed without saving before Excel quits, so no save
+                        ' prompt can block the Quit call. Each object is released so the Excel
+                        ' process is not held open by this reference.
+                        If Not oBook Is Nothing Then
+                            oBook.Close(False)
+                            System.Runtime.InteropServices.Marshal.ReleaseComObject(oBook)
+                            oBook = Nothing
+                        End If
+
+                        If Not oExcel Is Nothing Then
+                            oExcel.Quit()
+                            System.Runtime.InteropServices.Marshal.ReleaseComObject(oExcel)
+                            oExcel = Nothing
+                        End If
+
+                    End If
+                End If
+            End If
+
+        End If
+        'refine the table
+        If limitDisplay = "Yes" Then
+            ' The grid gets a copy, while parseTable keeps temp_table itself. Later edits in the
+            ' grid do not reach parseTable, and the reverse is also true. If Delimiter matched
+            ' none of Comma, Tab, Single or Excel, the table has no columns and the grid shows
+            ' nothing.
+            InputFileForm.dataSelDisp.DataSource = temp_table.Copy()
+            parseTable = temp_table
+        Else
+            InputFileForm.dataImportDisplay.DataSource = temp_table.Copy()
+            parseTable = temp_table
+        End If
+    End Sub
+
+End Class

@@ -1,0 +1,38 @@
+Imports Microsoft.VisualBasic
+Imports AlarmThresh.AnlyUtil
+Imports System.Data.SqlServerCe
+Imports System
+
+Partial Public Class MainMenu
+    Inherits WorkTemplate
+
+    Public Sub New()
+        MyBase.New()
+
+        Me.nxtCtlDict = New Dictionary(Of String, String) From {
+            {"FileContentsLabel", "FileContentsLabel"},
+            {"ImpFileLabel", "ImpFileLabel"},
+            {"ImportFile", "ImpFileLabel"},
+            {"chkSamples", "chkSamples"},
+            {"dataErrs", "lblErrs"},
+            {"lblErrs", "lblErrs"},
+            {"parseDisplay", "FileContentsLabel"}
+        }
+        ' This call is required by the designer.
+        Me.InitializeComponent()
+
+
+        ' Add any initialization after the InitializeComponent() call.
+        Me.FileContentsLabel.AccessibleDescription = CType(getHelpStr("FileContentsLabel"), String)
+        Me.ImpFileLabel.AccessibleDescription = CType(getHelpStr("ImpFileLabel"), String)
+        ' Uses the label's key on purpose, so the box and its label read the same help.
+        Me.ImportFile.AccessibleDescription = CType(getHelpStr("ImpFileLabel"), String)
+
+        Me.chkSamples.AccessibleDescription = CType(getHelpStr("chkSamples"), String)
+
+        ' The grid has no help key of its own and shares the error label's text.
+        Me.dataErrs.AccessibleDescription = CType(getHelpStr("lblErrs"), String)
+        Me.lblErrs.AccessibleDescription = CType(getHelpStr("lblErrs"), String)
+        Me.parseDisplay.AccessibleDescription = CType(getHelpStr("FileContentsLabel"), String)
+    End Sub
+End Class
