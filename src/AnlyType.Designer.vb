@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class Gather
+Partial Class AnlyType
     Inherits WorkTemplate
 
     'Form overrides dispose to clean up the component list.
@@ -29,6 +29,7 @@ Partial Class Gather
         Me.cmbScan = New System.Windows.Forms.ComboBox
         Me.Label1 = New System.Windows.Forms.Label
         Me.Label2 = New System.Windows.Forms.Label
+        Me.prgProcess = New System.Windows.Forms.ProgressBar
         Me.SuspendLayout()
         '
         'tplHeader
@@ -111,11 +112,20 @@ Partial Class Gather
         Me.Label2.TabIndex = 7
         Me.Label2.Text = "Reset Type"
         '
-        'Gather
+        'prgProcess
+        '
+        Me.prgProcess.AccessibleName = "Progress bar"
+        Me.prgProcess.Location = New System.Drawing.Point(55, 480)
+        Me.prgProcess.Name = "prgProcess"
+        Me.prgProcess.Size = New System.Drawing.Size(466, 23)
+        Me.prgProcess.TabIndex = 8
+        '
+        'AnlyType
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(555, 524)
+        Me.Controls.Add(Me.prgProcess)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.cmbScan)
@@ -123,7 +133,7 @@ Partial Class Gather
         Me.Controls.Add(Me.chkTstIsSample)
         Me.Controls.Add(Me.chkTstFacility)
         Me.Controls.Add(Me.chkCommonThresh)
-        Me.Name = "Gather"
+        Me.Name = "AnlyType"
         Me.Text = "Gather"
         Me.Controls.SetChildIndex(Me.chkCommonThresh, 0)
         Me.Controls.SetChildIndex(Me.tplHeader, 0)
@@ -133,6 +143,7 @@ Partial Class Gather
         Me.Controls.SetChildIndex(Me.cmbScan, 0)
         Me.Controls.SetChildIndex(Me.Label1, 0)
         Me.Controls.SetChildIndex(Me.Label2, 0)
+        Me.Controls.SetChildIndex(Me.prgProcess, 0)
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
@@ -144,4 +155,5 @@ Partial Class Gather
     Friend WithEvents cmbScan As System.Windows.Forms.ComboBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents prgProcess As System.Windows.Forms.ProgressBar
 End Class
