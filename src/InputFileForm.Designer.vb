@@ -208,6 +208,7 @@ Partial Class InputFileForm
         '
         'dataImportDisplay
         '
+        Me.dataImportDisplay.AllowUserToAddRows = False
         Me.dataImportDisplay.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         DataGridViewCellStyle7.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle7.BackColor = System.Drawing.SystemColors.Control

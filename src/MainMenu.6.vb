@@ -338,9 +338,8 @@ Partial Public Class MainMenu
                 'If not the logic infers no header.
                 InputFileForm.HdrDropDown.SelectedItem = "No"
             End If
-            InputFileForm.DateColDropDown.SelectedItem = 1.ToString
-            InputFileForm.TimeColDropDown.SelectedItem = 2.ToString
-            InputFileForm.FacilityColDropDown.SelectedItem = 3.ToString
+            ' The column choices stay as reset_from_dropdown set them (date 1, the others none):
+            ' its items are Integers, which the strings "1" to "3" would not select.
         End If
     End Sub
     Private Sub DispInputForm(ByVal aFileName As String, ByVal fileExt As String)
@@ -507,7 +506,7 @@ Partial Public Class MainMenu
         AnlyUtil.showSampleInfo(lblFixedSample, lblSampleLeaf, chkSamples.Checked)
     End Sub
 
-    Private Sub setFormDesc()
+    Private Sub setFormDesc() Handles Me.VisibleChanged
         setDesc(Me.Name)
         MainAlarm.gatherForm.prgProcess.Value = 0
         MainAlarm.allChkCheckEnable()

@@ -318,6 +318,7 @@ Partial Class MainMenu : Inherits WorkTemplate
         '
         'GuiDescsDataGridView
         '
+        Me.GuiDescsDataGridView.AllowUserToAddRows = False
         Me.GuiDescsDataGridView.AutoGenerateColumns = False
         Me.GuiDescsDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.GuiDescsDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2})
