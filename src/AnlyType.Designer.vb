@@ -115,7 +115,7 @@ Partial Class AnlyType
         'prgProcess
         '
         Me.prgProcess.AccessibleName = "Progress bar"
-        Me.prgProcess.Location = New System.Drawing.Point(55, 480)
+        Me.prgProcess.Location = New System.Drawing.Point(55, 250)
         Me.prgProcess.Name = "prgProcess"
         Me.prgProcess.Size = New System.Drawing.Size(466, 23)
         Me.prgProcess.TabIndex = 8

@@ -17,6 +17,12 @@ Public Class BrowseFac
         ' relation, so it shows only the rows for the selected unit.
         Me.RtpDateFacsTableAdapter.Fill(Me.AlarmThreshDataSet2.rtpDateFacs)
         Me.ThreshFacsTableAdapter.Fill(Me.AlarmThreshDataSet2.threshFacs)
+        ' Mono drops a relation name set while the parent binding source is initializing, so it
+        ' is set again here, when threshFacs has its rows, and the dates grid is bound again to
+        ' match its columns to the dates.
+        Me.RtpDateFacsBindingSource.DataMember = "fk_fac_rptDatesFaq"
+        Me.RtpDateFacsDataGridView.DataSource = Nothing
+        Me.RtpDateFacsDataGridView.DataSource = Me.RtpDateFacsBindingSource
         'set all of the descriptions in the on-screen text box once the form loads
         Call setFormDesc()
 
@@ -77,6 +83,14 @@ Public Class BrowseFac
     Private Sub RtpDateFacsDataGridView_DataBindingComplete(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewBindingCompleteEventArgs) Handles RtpDateFacsDataGridView.DataBindingComplete
         'set the taly value everytime the detection date data grid view is updated
         uxAlarmCount.Text = CStr(RtpDateFacsDataGridView.RowCount)
+    End Sub
+
+    ''' <summary>
+    ''' Mono raises DataBindingComplete only when the grid is bound, not when another unit is
+    ''' chosen, so the count also follows the dates' list.
+    ''' </summary>
+    Private Sub RtpDateFacsBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles RtpDateFacsBindingSource.ListChanged
+        uxAlarmCount.Text = CStr(RtpDateFacsBindingSource.Count)
     End Sub
 
     Private Sub Ctl_HelpRequested(ByVal sender As Object, ByVal hlpevent As System.Windows.Forms.HelpEventArgs) Handles uxAlarmCount.HelpRequested, ThreshFacsDataGridView.HelpRequested, RtpDateFacsDataGridView.HelpRequested, lblAlarms.HelpRequested, uxSpatialThreshLabel.HelpRequested

@@ -329,6 +329,7 @@ Partial Class ThreshFac
         '
         'ThreshFacsDataGridView
         '
+        Me.ThreshFacsDataGridView.AllowUserToAddRows = False
         Me.ThreshFacsDataGridView.AutoGenerateColumns = False
         Me.ThreshFacsDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.ThreshFacsDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5})
