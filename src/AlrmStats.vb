@@ -457,13 +457,13 @@ jump1:
     Shared Function getminMatchminRecurr(ByVal pfac As String, ByVal pmaxThreshDefault As Integer, ByVal pminRecurr As Integer, ByVal tb As AlarmThreshDataSet2.calcThreshFacsDataTable)
         Dim myrow As AlarmThreshDataSet2.calcThreshFacsRow
 
-        Dim recs = (From mythreshfac In tb Select (mythreshfac.minRecurr))
-        ' maxrec and the thresh lookup below cover every fac, not only pfac; getRowbyThresh then
-        ' restricts the result to pfac. recs.Max throws on an empty table.
+        Dim recs = (From mythreshfac In tb Where (mythreshfac.fac = pfac) Select (mythreshfac.minRecurr))
+        ' maxrec and the thresh lookup below cover pfac's rows only. recs.Max throws when pfac has
+        ' no rows.
         Dim maxrec As Integer = recs.Max
         Dim myRecurrences = (From mythreshfac In tb Where (mythreshfac.minRecurr >= pminRecurr And mythreshfac.fac = pfac) Select (mythreshfac.minRecurr))
         Dim min As Integer = myRecurrences.DefaultIfEmpty(maxrec).Min
-        Dim smallestRecurr As Integer = (From mythreshfac In tb Where (mythreshfac.minRecurr = min) Select (mythreshfac.thresh)).Min
+        Dim smallestRecurr As Integer = (From mythreshfac In tb Where (mythreshfac.minRecurr = min And mythreshfac.fac = pfac) Select (mythreshfac.thresh)).Min
 
         myrow = getRowbyThresh(pfac, smallestRecurr, tb)
         'WARNING!! REVISIT, if hits maxThresh again will match and reset the perc1 with and inputed perc which

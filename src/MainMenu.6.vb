@@ -324,7 +324,8 @@ Partial Public Class MainMenu
             ' A one-row file is a single record, so there is no header and only column 1 holds
             ' dates.
             InputFileForm.HdrDropDown.SelectedItem = "No"
-            InputFileForm.DateColDropDown.SelectedItem = 1.ToString
+            ' Column 1 is already the date choice, as reset_from_dropdown set it in the list's own
+            ' item type; the string "1" would select nothing among Integers.
             InputFileForm.TimeColDropDown.SelectedItem = "none"
             InputFileForm.FacilityColDropDown.SelectedItem = "none"
             FileInfo.Header = "No"
