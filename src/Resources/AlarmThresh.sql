@@ -1,6 +1,5 @@
 -- Schema of the program's database, Resources/AlarmThresh.sdf beside the program. The build makes
 -- that file from this script when there is none.
-PRAGMA journal_mode = WAL;
 CREATE TABLE alrmDateFacs (alrmDate DATETIME, alrmFac NVARCHAR(300));
 CREATE TABLE calcThreshFacs (fac NVARCHAR(300), thresh INT, perc FLOAT, stdDev FLOAT, minRecurr INT);
 CREATE TABLE facDisambiguation (fac NVARCHAR(300) NOT NULL, facCount INT, facIndex INT);

@@ -31,7 +31,7 @@ Public Class SqlCeConnection
         If String.IsNullOrEmpty(dataDir) Then dataDir = AppDomain.CurrentDomain.BaseDirectory
         source = source.Replace("|DataDirectory|", dataDir.TrimEnd("\"c, "/"c) & "\").Replace("\"c, Path.DirectorySeparatorChar)
         If Not File.Exists(source) Then Throw New SqliteException("The database file " & source & " does not exist.")
-        Inner = New SqliteConnection("Data Source=" & source & ";Synchronous=Off")
+        Inner = New SqliteConnection("Data Source=" & source & ";Synchronous=Off;Journal Mode=Wal")
         Inner.Open()
     End Sub
 
