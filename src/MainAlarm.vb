@@ -29,6 +29,11 @@ Public Class MainAlarm
         ' SystemEvents is static and keeps a reference to this form through the handler, so it
         ' must be removed here or the form is never collected.
         RemoveHandler Microsoft.Win32.SystemEvents.UserPreferenceChanged, AddressOf UserPreferenceChanged
+        ' The step forms go with the main window: Mono finalizes forms left undisposed when the
+        ' program ends, and a form's tool strip then throws.
+        For Each stepForm As Form In {inputForm, gatherForm, anlyTypeForm, threshForm, threshFacForm, threshCommFacForm, reportForm}
+            stepForm.Dispose()
+        Next
 
     End Sub
 
