@@ -3,35 +3,50 @@ Option Explicit On
 
 Partial Public Class AlarmThreshDataSet2
     Inherits Global.System.Data.DataSet
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Public Delegate Sub alrmDateFacsRowChangeEventHandler(ByVal sender As Object, ByVal e As alrmDateFacsRowChangeEvent)
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Public Delegate Sub alrmDatesRowChangeEventHandler(ByVal sender As Object, ByVal e As alrmDatesRowChangeEvent)
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Public Delegate Sub calcThreshFacsRowChangeEventHandler(ByVal sender As Object, ByVal e As calcThreshFacsRowChangeEvent)
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Public Delegate Sub facDisambiguationRowChangeEventHandler(ByVal sender As Object, ByVal e As facDisambiguationRowChangeEvent)
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Public Delegate Sub rptDatesRowChangeEventHandler(ByVal sender As Object, ByVal e As rptDatesRowChangeEvent)
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Public Delegate Sub sourceHeadingsRowChangeEventHandler(ByVal sender As Object, ByVal e As sourceHeadingsRowChangeEvent)
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Public Delegate Sub sourceTypeRowChangeEventHandler(ByVal sender As Object, ByVal e As sourceTypeRowChangeEvent)
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Public Delegate Sub threshFacsRowChangeEventHandler(ByVal sender As Object, ByVal e As threshFacsRowChangeEvent)
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Public Delegate Sub UserChoicesRowChangeEventHandler(ByVal sender As Object, ByVal e As UserChoicesRowChangeEvent)
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Public Delegate Sub rptCountRowChangeEventHandler(ByVal sender As Object, ByVal e As rptCountRowChangeEvent)
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Public Delegate Sub guiDescsRowChangeEventHandler(ByVal sender As Object, ByVal e As guiDescsRowChangeEvent)
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Public Delegate Sub rtpDateFacsRowChangeEventHandler(ByVal sender As Object, ByVal e As rtpDateFacsRowChangeEvent)
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Public Delegate Sub scratchAlarmsRowChangeEventHandler(ByVal sender As Object, ByVal e As scratchAlarmsRowChangeEvent)
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Public Delegate Sub scratchThreshFreqRowChangeEventHandler(ByVal sender As Object, ByVal e As scratchThreshFreqRowChangeEvent)
-        '''<summary>
+    
+    '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
     Public Class rptCountRow
@@ -60,7 +75,6 @@ Partial Public Class AlarmThreshDataSet2
                 Me(Me.tablerptCount.rptCountColColumn) = value
             End Set
         End Property
-        
     End Class
     
     '''<summary>
@@ -103,7 +117,6 @@ Partial Public Class AlarmThreshDataSet2
                 Me(Me.tableguiDescs.DescColumn) = value
             End Set
         End Property
-        
     End Class
     
     '''<summary>
@@ -150,7 +163,6 @@ Partial Public Class AlarmThreshDataSet2
                 Me(Me.tablertpDateFacs.facColumn) = value
             End Set
         End Property
-        
     End Class
     
     '''<summary>
@@ -182,7 +194,6 @@ Partial Public Class AlarmThreshDataSet2
                 Me(Me.tablescratchAlarms.alrmDateColumn) = value
             End Set
         End Property
-        
     End Class
     
     '''<summary>
@@ -266,7 +277,6 @@ Partial Public Class AlarmThreshDataSet2
                 Me(Me.tablescratchThreshFreq.minRecurrColumn) = value
             End Set
         End Property
-        
     End Class
     
     '''<summary>
