@@ -5,17 +5,8 @@ Imports System.IO
 Imports Mono.Data.Sqlite
 
 Public Class SqlCeConnection
-    Implements IDisposable
-
     Public Property ConnectionString As String
     Friend Inner As SqliteConnection
-
-    Public Sub New()
-    End Sub
-
-    Public Sub New(ByVal connectionString As String)
-        Me.ConnectionString = connectionString
-    End Sub
 
     ''' <summary>
     ''' Opens the file that Data Source names. |DataDirectory| is the AppDomain's DataDirectory, or
@@ -37,10 +28,6 @@ Public Class SqlCeConnection
 
     Public Sub Close()
         If Inner IsNot Nothing Then Inner.Close()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Close()
     End Sub
 End Class
 
@@ -74,8 +61,8 @@ Public Class SqlCeParameterCollection
 End Class
 
 Public Class SqlCeCommand
-    Public Property CommandText As String
-    Public Property Connection As SqlCeConnection
+    Private ReadOnly CommandText As String
+    Private ReadOnly Connection As SqlCeConnection
     Public ReadOnly Property Parameters As New SqlCeParameterCollection
 
     Public Sub New(ByVal commandText As String, ByVal connection As SqlCeConnection)
