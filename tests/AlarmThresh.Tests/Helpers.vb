@@ -118,9 +118,8 @@ Friend Module Ui
     End Function
 
     Public Sub ClearWork()
-        For Each table In {"alrmDateFacs", "calcThreshFacs", "rtpDateFacs", "scratchAlarms", "scratchThreshFreq", "threshFacs"}
-            Sql("DELETE FROM " & table)
-        Next
+        Call New MngThresh().clearTables()
+        AnlyUtil.clearTable("alrmDateFacs")
         Messages.Clear()
         Answer = "OK"
     End Sub
@@ -129,7 +128,7 @@ Friend Module Ui
     ''' Stores events as Gather Data does and reloads MainMenu.DateFacs from them.
     ''' </summary>
     Public Sub StoreEvents(ByVal events As IEnumerable(Of Tuple(Of Date, String)))
-        Sql("DELETE FROM alrmDateFacs")
+        AnlyUtil.clearTable("alrmDateFacs")
         For Each ev In events
             Sql("INSERT INTO alrmDateFacs (alrmDate, alrmFac) VALUES (@p0, @p1)", ev.Item1, ev.Item2)
         Next
