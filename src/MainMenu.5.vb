@@ -33,6 +33,8 @@ Partial Public Class MainMenu
         Dim standardDataTable As New DataTable
         Dim srm As StreamReader
         Dim lineValueStr, rowString As String
+        ' Each preview listed the malformed lines it read; processing lists every one once.
+        errsTable.Rows.Clear()
 
         ' The branch is chosen by a substring of FileInfo.Delimiter, tested in this order, so a
         ' value containing both "Comma" and "Tab" is read as comma-separated. If no branch
@@ -218,7 +220,7 @@ Partial Public Class MainMenu
                     End If
                 Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
                     ' Add a row to the errors table for each malformed line error.
-                    errsTable.Rows.Add(standardReader.ErrorLineNumber, "Malformed line:" & standardReader.ErrorLine.Substring(1, 40) & "... ")
+                    errsTable.Rows.Add(standardReader.ErrorLineNumber, "Malformed line:" & Strings.Left(standardReader.ErrorLine, 40) & "... ")
 
                     ' The malformed line is rejected by ReadFields, so it adds no row. The parser
                     ' moves past it and reading continues with the next line.
@@ -416,7 +418,7 @@ Partial Public Class MainMenu
                         End If
                     Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
                         ' Add a row to the errors table for each malformed line error.
-                        errsTable.Rows.Add(standardReader.ErrorLineNumber, "Malformed line:" & standardReader.ErrorLine.Substring(1, 40) & "... ")
+                        errsTable.Rows.Add(standardReader.ErrorLineNumber, "Malformed line:" & Strings.Left(standardReader.ErrorLine, 40) & "... ")
 
                         numMalformedLineErrors += 1
 

@@ -27,6 +27,25 @@ Public Class GatherTests
     End Sub
 
     <Fact>
+    Public Sub MalformedLinesAreListedOnceAndTheGoodLinesGathered()
+        Run(Sub()
+                ClearWork()
+                NewErrors()
+                Dim longLine = "6/3/2024,""10:00""x,South of the river and the old mill"
+                Dim path = WriteFile("malformed.csv", "Date,Time,Unit" & vbLf & "6/1/2024,08:00,North" & vbLf & "6/2/2024,""09:00""x,South" & vbLf & longLine & vbLf & "6/4/2024,11:00,South" & vbLf)
+                MainMenu.FileInfo = New FileInfo With {.FullFileName = path, .Delimiter = "Comma", .Header = "Yes", .DatePosition = "1", .TimePosition = "2", .FacilityPosition = "3", .CountPosition = "none"}
+                Dim menu = Forms.MainMenu
+                menu.GetRowCount(path, ",")
+                menu.DisplayParseLines(path, ",", "Yes")
+                menu.ProcessFile()
+                menu.updateAlrmDateFacs(True, MainMenu.parseTable)
+                Dim stored = New AlarmThreshDataSet2TableAdapters.alrmDateFacsTableAdapter().GetData().OrderBy(Function(r) r.alrmDate).ToList()
+                Assert.Equal({#6/1/2024 8:00:00 AM#, #6/4/2024 11:00:00 AM#}, stored.Select(Function(r) r.alrmDate))
+                Assert.Equal({"3 Malformed line:6/2/2024,""09:00""x,South... ", "4 Malformed line:" & longLine.Substring(0, 40) & "... "}, MainMenu.errsTable.Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(1)))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub CountColumnRepeatsEachLineAndSingleLineReadsOneLine()
         Run(Sub()
                 NewErrors()
