@@ -52,7 +52,7 @@ Partial Class AnlyType
         '
         'chkTstFacility
         '
-        Me.chkTstFacility.AccessibleName = "Same Threshold Across Facilties"
+        Me.chkTstFacility.AccessibleName = "Test Facility"
         Me.chkTstFacility.AutoSize = True
         Me.chkTstFacility.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.chkTstFacility.ForeColor = System.Drawing.SystemColors.AppWorkspace
@@ -65,7 +65,7 @@ Partial Class AnlyType
         '
         'chkTstIsSample
         '
-        Me.chkTstIsSample.AccessibleName = "Same Threshold Across Facilties"
+        Me.chkTstIsSample.AccessibleName = "Test Is Sample"
         Me.chkTstIsSample.AutoSize = True
         Me.chkTstIsSample.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.chkTstIsSample.ForeColor = System.Drawing.SystemColors.AppWorkspace

@@ -184,15 +184,20 @@ Public Class AnlyUtil
     Public Shared Sub fillscratchAlarms(ByVal facAlrmDates As List(Of DateTime))
         Dim conn As SqlCeConnection = getOpenConn()
         clearTable("scratchAlarms")
-        Dim inscmd As SqlCeCommand = getStringParamCmd("insert into scratchAlarms (alrmDate) values (@dt) ", conn, "@dt")
+        Dim inscmd As New SqlCeCommand("insert into scratchAlarms (alrmDate) values (@dt) ", conn)
+        ' A date parameter passes each date as a date, not as text in the machine's culture.
+        inscmd.Parameters.Add("@dt", SqlDbType.DateTime)
 
-        For Each alrmDate As DateTime In facAlrmDates
-            ' One command is reused, and only the parameter value changes on each row.
-            inscmd.Parameters("@dt").Value = alrmDate
+        Try
+            For Each alrmDate As DateTime In facAlrmDates
+                ' One command is reused, and only the parameter value changes on each row.
+                inscmd.Parameters("@dt").Value = alrmDate
 
-            inscmd.ExecuteNonQuery()
-        Next
-        conn.Close()
+                inscmd.ExecuteNonQuery()
+            Next
+        Finally
+            conn.Close()
+        End Try
 
 
     End Sub
@@ -520,7 +525,7 @@ Public Class AnlyUtil
     End Sub
     Public Shared Sub setDescImplementation(ByVal myBS As BindingSource, ByVal helpNameCtl As Control, ByVal ctlName As String)
         ' Narrows the bound descriptions to the row for this control.
-        myBS.Filter = "label='" & ctlName & "'"
+        myBS.Filter = "label='" & Replace(ctlName, "'", "''") & "'"
         helpNameCtl.Text = ctlName
         CopyLabelName(helpNameCtl, ctlName)
     End Sub
@@ -545,10 +550,10 @@ Public Class AnlyUtil
             MyMsgBox("Exceeded  the maximum allowed value - maximum is " & maxVal)
             txtBox.Text = maxVal
             txtBox.SelectAll()
-
+            currText = txtBox.Text
         End If
-        ' Returns what was typed even when it was over the limit. With maxVal 50 and "70" typed,
-        ' the box shows 50 but "70" is returned. Returns "NaN" when the text is not a number.
+        ' Returns the box's value, clamped to maxVal: with maxVal 50 and "70" typed, the box shows
+        ' 50 and "50" is returned. Returns "NaN" when the text is not a number.
         Return currText
     End Function
     Public Shared Sub canOpen(ByVal filename As String, ByVal filext As String)

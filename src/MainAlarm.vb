@@ -225,9 +225,6 @@ Public Class MainAlarm
                 ' and reset are set; otherwise the existing results are reused.
                 If Not closeEnough And cntrNot20Val <> 0 And resetKey <> "" Then
                     Me.Cursor = Cursors.WaitCursor
-                    thrshMng = New MngThresh(cntrNot20Val, resetKey, strScanWindow, thinValue)
-                    ' Tables are cleared before the new fill so old and new results never mix.
-                    thrshMng.clearTables()
                     If MainMenu.DateFacs.Count > MainMenu.SlowRecNum Then
                         Dim msg As String = "Number of dates, " & CStr(MainMenu.DateFacs.Count) & "," & vbCrLf & "is greater than the number where processing slows, " & MainMenu.SlowRecNum & vbCrLf & "Do you want to continue?"
                         Dim decision = MessageBox.Show(msg, "Threshold Alarm Tool", MessageBoxButtons.OKCancel, MessageBoxIcon.None, MessageBoxDefaultButton.Button2)
@@ -238,6 +235,11 @@ Public Class MainAlarm
                             Exit Sub
                         End If
                     End If
+                    ' The manager and tables change only once the user goes on, so Cancel keeps
+                    ' the results there were. Tables are cleared before the new fill so old and
+                    ' new results never mix.
+                    thrshMng = New MngThresh(cntrNot20Val, resetKey, strScanWindow, thinValue)
+                    thrshMng.clearTables()
                     thrshMng.fillCalcs()
                     thrshMng.calcPerc95FillAlarms(gatherForm.prgProcess)
                     Me.Cursor = Cursors.Default

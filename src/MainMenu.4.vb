@@ -169,12 +169,14 @@ Partial Public Class MainMenu
                     errsTable.Rows.Add(parser.ErrorLineNumber, "Malformed line:" + Strings.Left(parser.ErrorLine, 40) + "... ")
                 Catch ex As Exception
                     ' Any other failure stops the whole load and is rethrown with the original
-                    ' message attached.
+                    ' message attached, once the parser has let go of the file.
+                    parser.Close()
                     Throw New System.ApplicationException("Error in file parsing: " + ex.Message)
                 End Try
                 rowIndex = rowIndex + 1
                 lineCount = lineCount + 1
             End While
+            parser.Close()
             parser = Nothing
         Else
             If FileInfo.Delimiter.Contains("Tab") Then
@@ -308,15 +310,17 @@ Partial Public Class MainMenu
                 ' its own row in a single Date column. The header setting, the row limit and the
                 ' column positions are not applied here.
                 If FileInfo.Delimiter.Contains("Single") Then
-                    Dim objreader As New System.IO.StreamReader(FileInfo.FullFileName)
-                    fileLine = objreader.ReadLine
-                    temp_table.Columns.Add("Date", GetType(String))
-                    ' vbTab is a one-character string, so the split is on tab characters.
-                    For Each ColumnHead In fileLine.Split(vbTab)
-                        temp_table.Rows.Add(ColumnHead.ToString)
-                    Next
+                    Using objreader As New System.IO.StreamReader(FileInfo.FullFileName)
+                        fileLine = objreader.ReadLine
+                        temp_table.Columns.Add("Date", GetType(String))
+                        ' vbTab is a one-character string, so the split is on tab characters. An
+                        ' empty file has no line and gives one empty value.
+                        For Each ColumnHead In Split(fileLine, vbTab)
+                            temp_table.Rows.Add(ColumnHead.ToString)
+                        Next
 
-                    objreader.Close()
+                        objreader.Close()
+                    End Using
                 Else
                     If FileInfo.Delimiter.Contains("Excel") Then
                         Dim oExcel As Object
@@ -332,137 +336,138 @@ Partial Public Class MainMenu
                         ' resolved at run time, and Excel must be installed for CreateObject to
                         ' succeed.
                         oExcel = CreateObject("Excel.Application")
-                        oBook = oExcel.Workbooks.Open(aFileName)
-                        ' Only the first worksheet is read. Worksheet indexes start at 1.
-                        oSheet = oBook.Worksheets(1)
+                        Try
+                            oBook = oExcel.Workbooks.Open(aFileName)
+                            ' Only the first worksheet is read. Worksheet indexes start at 1.
+                            oSheet = oBook.Worksheets(1)
 
-                        If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" And FileInfo.FacilityPosition <> "0" And FileInfo.FacilityPosition <> "none" And FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
-                            temp_table.Columns.Add("Date", GetType(String))
-                            temp_table.Columns.Add("Time", GetType(String))
-                            temp_table.Columns.Add("Spatial Unit", GetType(String))
-                            temp_table.Columns.Add("Count", GetType(String))
-                        Else
-                            If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" And FileInfo.FacilityPosition <> "0" And FileInfo.FacilityPosition <> "none" Then
+                            If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" And FileInfo.FacilityPosition <> "0" And FileInfo.FacilityPosition <> "none" And FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
                                 temp_table.Columns.Add("Date", GetType(String))
                                 temp_table.Columns.Add("Time", GetType(String))
                                 temp_table.Columns.Add("Spatial Unit", GetType(String))
+                                temp_table.Columns.Add("Count", GetType(String))
                             Else
-                                If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" And FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
+                                If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" And FileInfo.FacilityPosition <> "0" And FileInfo.FacilityPosition <> "none" Then
                                     temp_table.Columns.Add("Date", GetType(String))
                                     temp_table.Columns.Add("Time", GetType(String))
-                                    temp_table.Columns.Add("Count", GetType(String))
+                                    temp_table.Columns.Add("Spatial Unit", GetType(String))
                                 Else
-                                    If FileInfo.FacilityPosition <> "0" And FileInfo.FacilityPosition <> "none" And FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
+                                    If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" And FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
                                         temp_table.Columns.Add("Date", GetType(String))
-                                        temp_table.Columns.Add("Spatial Unit", GetType(String))
+                                        temp_table.Columns.Add("Time", GetType(String))
                                         temp_table.Columns.Add("Count", GetType(String))
                                     Else
-                                        If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" Then
+                                        If FileInfo.FacilityPosition <> "0" And FileInfo.FacilityPosition <> "none" And FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
                                             temp_table.Columns.Add("Date", GetType(String))
-                                            temp_table.Columns.Add("Time", GetType(String))
+                                            temp_table.Columns.Add("Spatial Unit", GetType(String))
+                                            temp_table.Columns.Add("Count", GetType(String))
                                         Else
-                                            If FileInfo.FacilityPosition <> "0" And FileInfo.FacilityPosition <> "none" Then
+                                            If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" Then
                                                 temp_table.Columns.Add("Date", GetType(String))
-                                                temp_table.Columns.Add("Spatial Unit", GetType(String))
+                                                temp_table.Columns.Add("Time", GetType(String))
                                             Else
-                                                If FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
+                                                If FileInfo.FacilityPosition <> "0" And FileInfo.FacilityPosition <> "none" Then
                                                     temp_table.Columns.Add("Date", GetType(String))
-                                                    temp_table.Columns.Add("Count", GetType(String))
+                                                    temp_table.Columns.Add("Spatial Unit", GetType(String))
                                                 Else
-                                                    temp_table.Columns.Add("Date", GetType(String))
+                                                    If FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
+                                                        temp_table.Columns.Add("Date", GetType(String))
+                                                        temp_table.Columns.Add("Count", GetType(String))
+                                                    Else
+                                                        temp_table.Columns.Add("Date", GetType(String))
+                                                    End If
                                                 End If
-                                            End If
 
+                                            End If
                                         End If
                                     End If
                                 End If
                             End If
-                        End If
-                        ' These are cleared once, before the row loop, not per row. An empty cell
-                        ' therefore leaves the value from the row above in that field.
-                        dateVal = Nothing
-                        timeVal = Nothing
-                        facVal = Nothing
-                        countVal = Nothing
-                        recCount = 1
-                        Dim colCount As Integer = 1
-                        ' Sheet rows and columns are 1-based. With a header, row 1 is the header,
-                        ' so data starts at row 2. The column count comes from
-                        ' FileInfo.ColumnCount, not from the sheet's used range.
-                        For recCount = 1 To rowLimit
-                            For colCount = 1 To FileInfo.ColumnCount
-                                'if there are no characters in the dataset
-                                If (recCount = 1 And FileInfo.Header = "Yes") Then
-                                    If headerField <> "" Then
-                                        headerField = headerField + "," + oSheet.Cells(recCount, colCount).Value.ToString
-                                    Else
-                                        headerField = headerField + oSheet.Cells(recCount, colCount).Value.ToString
-                                    End If
-                                Else
-                                    ' charAlpha is overwritten by every cell in the row, so only
-                                    ' the last column (ColumnCount) decides whether the row is
-                                    ' kept. With 4 columns, a row whose column 4 is empty is
-                                    ' dropped even if columns 1 to 3 are filled. A row with an
-                                    ' empty column 2 but a filled column 4 is added.
-                                    If oSheet.Cells(recCount, colCount).Value Is Nothing Then
-                                        charAlpha = "no"
-                                    Else
-                                        If String.Equals(colCount.ToString, FileInfo.DatePosition) Then
-                                            ' The cell value is converted to String on assignment.
-                                            ' A date cell therefore becomes text in the current
-                                            ' culture's format.
-                                            dateVal = oSheet.Cells(recCount, colCount).Value
-                                        ElseIf String.Equals(colCount.ToString, FileInfo.TimePosition) Then
-                                            Try
-                                                ' Excel stores a time of day as a fraction of a day,
-                                                ' so 0.75 becomes "18:00:00" and 1.25 becomes
-                                                ' "1.06:00:00". A value that cannot be taken as a
-                                                ' number of days, such as text, falls back to the
-                                                ' cell's own string.
-                                                Dim timeValue As TimeSpan = TimeSpan.FromDays(oSheet.Cells(recCount, colCount).Value)
-                                                timeVal = timeValue.ToString
-                                            Catch ex As Exception
-                                                timeVal = oSheet.Cells(recCount, colCount).Value.ToString
-                                            End Try
-                                        ElseIf String.Equals(colCount.ToString, FileInfo.FacilityPosition) Then
-                                            facVal = oSheet.Cells(recCount, colCount).Value
-                                        ElseIf String.Equals(colCount.ToString, FileInfo.CountPosition) Then
-                                            countVal = oSheet.Cells(recCount, colCount).Value
-                                        End If
-                                        ' A filled cell resets the flag, so one empty cell earlier
-                                        ' in the row does not cause the row to be skipped.
-                                        charAlpha = "yes"
-                                    End If
-                                End If
-                            Next
-                            If (recCount = 1 And FileInfo.Header = "Yes") Then
-                                ' do nothing
-                            Else
-                                ' Rows whose last column is empty are left out. Their values still
-                                ' stay in dateVal and the other fields for the next row.
-                                If charAlpha <> "no" Then
-                                    If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" And FileInfo.FacilityPosition <> "0" And FileInfo.FacilityPosition <> "none" And FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
-                                        temp_table.Rows.Add(dateVal, timeVal, facVal, countVal)
-                                    Else
-                                        If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" And FileInfo.FacilityPosition <> "0" And FileInfo.FacilityPosition <> "none" Then
-                                            temp_table.Rows.Add(dateVal, timeVal, facVal)
+                            recCount = 1
+                            Dim colCount As Integer = 1
+                            ' Sheet rows and columns are 1-based. With a header, row 1 is the header,
+                            ' so data starts at row 2. The column count comes from
+                            ' FileInfo.ColumnCount, not from the sheet's used range.
+                            For recCount = 1 To rowLimit
+                                ' These are cleared for each row, so an empty cell leaves its field
+                                ' empty and no value of the row above is carried into it.
+                                dateVal = Nothing
+                                timeVal = Nothing
+                                facVal = Nothing
+                                countVal = Nothing
+                                For colCount = 1 To FileInfo.ColumnCount
+                                    'if there are no characters in the dataset
+                                    If (recCount = 1 And FileInfo.Header = "Yes") Then
+                                        If headerField <> "" Then
+                                            headerField = headerField + "," + CStr(oSheet.Cells(recCount, colCount).Value)
                                         Else
-                                            If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" And FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
-                                                temp_table.Rows.Add(dateVal, timeVal, countVal)
+                                            headerField = headerField + CStr(oSheet.Cells(recCount, colCount).Value)
+                                        End If
+                                    Else
+                                        ' charAlpha is overwritten by every cell in the row, so only
+                                        ' the last column (ColumnCount) decides whether the row is
+                                        ' kept. With 4 columns, a row whose column 4 is empty is
+                                        ' dropped even if columns 1 to 3 are filled. A row with an
+                                        ' empty column 2 but a filled column 4 is added.
+                                        If oSheet.Cells(recCount, colCount).Value Is Nothing Then
+                                            charAlpha = "no"
+                                        Else
+                                            If String.Equals(colCount.ToString, FileInfo.DatePosition) Then
+                                                ' The cell value is converted to String on assignment.
+                                                ' A date cell therefore becomes text in the current
+                                                ' culture's format.
+                                                dateVal = oSheet.Cells(recCount, colCount).Value
+                                            ElseIf String.Equals(colCount.ToString, FileInfo.TimePosition) Then
+                                                Try
+                                                    ' Excel stores a time of day as a fraction of a day,
+                                                    ' so 0.75 becomes "18:00:00" and 1.25 becomes
+                                                    ' "1.06:00:00". A value that cannot be taken as a
+                                                    ' number of days, such as text, falls back to the
+                                                    ' cell's own string.
+                                                    Dim timeValue As TimeSpan = TimeSpan.FromDays(oSheet.Cells(recCount, colCount).Value)
+                                                    timeVal = timeValue.ToString
+                                                Catch ex As Exception
+                                                    timeVal = oSheet.Cells(recCount, colCount).Value.ToString
+                                                End Try
+                                            ElseIf String.Equals(colCount.ToString, FileInfo.FacilityPosition) Then
+                                                facVal = oSheet.Cells(recCount, colCount).Value
+                                            ElseIf String.Equals(colCount.ToString, FileInfo.CountPosition) Then
+                                                countVal = oSheet.Cells(recCount, colCount).Value
+                                            End If
+                                            ' A filled cell resets the flag, so one empty cell earlier
+                                            ' in the row does not cause the row to be skipped.
+                                            charAlpha = "yes"
+                                        End If
+                                    End If
+                                Next
+                                If (recCount = 1 And FileInfo.Header = "Yes") Then
+                                    ' do nothing
+                                Else
+                                    ' Rows whose last column is empty are left out.
+                                    If charAlpha <> "no" Then
+                                        If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" And FileInfo.FacilityPosition <> "0" And FileInfo.FacilityPosition <> "none" And FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
+                                            temp_table.Rows.Add(dateVal, timeVal, facVal, countVal)
+                                        Else
+                                            If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" And FileInfo.FacilityPosition <> "0" And FileInfo.FacilityPosition <> "none" Then
+                                                temp_table.Rows.Add(dateVal, timeVal, facVal)
                                             Else
-                                                If FileInfo.FacilityPosition <> "0" And FileInfo.FacilityPosition <> "none" And FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
-                                                    temp_table.Rows.Add(dateVal, facVal, countVal)
+                                                If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" And FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
+                                                    temp_table.Rows.Add(dateVal, timeVal, countVal)
                                                 Else
-                                                    If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" Then
-                                                        temp_table.Rows.Add(dateVal, timeVal)
+                                                    If FileInfo.FacilityPosition <> "0" And FileInfo.FacilityPosition <> "none" And FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
+                                                        temp_table.Rows.Add(dateVal, facVal, countVal)
                                                     Else
-                                                        If FileInfo.FacilityPosition <> "0" And FileInfo.FacilityPosition <> "none" Then
-                                                            temp_table.Rows.Add(dateVal, facVal)
+                                                        If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" Then
+                                                            temp_table.Rows.Add(dateVal, timeVal)
                                                         Else
-                                                            If FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
-                                                                temp_table.Rows.Add(dateVal, countVal)
+                                                            If FileInfo.FacilityPosition <> "0" And FileInfo.FacilityPosition <> "none" Then
+                                                                temp_table.Rows.Add(dateVal, facVal)
                                                             Else
-                                                                temp_table.Rows.Add(dateVal)
+                                                                If FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
+                                                                    temp_table.Rows.Add(dateVal, countVal)
+                                                                Else
+                                                                    temp_table.Rows.Add(dateVal)
+                                                                End If
                                                             End If
                                                         End If
                                                     End If
@@ -471,22 +476,23 @@ Partial Public Class MainMenu
                                         End If
                                     End If
                                 End If
+                            Next
+                        Finally
+                            ' The workbook is closed without saving before Excel quits, so no save
+                            ' prompt can block the Quit call. Each object is released so the Excel
+                            ' process is not held open by this reference, also after a failure.
+                            If Not oBook Is Nothing Then
+                                oBook.Close(False)
+                                System.Runtime.InteropServices.Marshal.ReleaseComObject(oBook)
+                                oBook = Nothing
                             End If
-                        Next
-                        ' The workbook is closed without saving before Excel quits, so no save
-                        ' prompt can block the Quit call. Each object is released so the Excel
-                        ' process is not held open by this reference.
-                        If Not oBook Is Nothing Then
-                            oBook.Close(False)
-                            System.Runtime.InteropServices.Marshal.ReleaseComObject(oBook)
-                            oBook = Nothing
-                        End If
 
-                        If Not oExcel Is Nothing Then
-                            oExcel.Quit()
-                            System.Runtime.InteropServices.Marshal.ReleaseComObject(oExcel)
-                            oExcel = Nothing
-                        End If
+                            If Not oExcel Is Nothing Then
+                                oExcel.Quit()
+                                System.Runtime.InteropServices.Marshal.ReleaseComObject(oExcel)
+                                oExcel = Nothing
+                            End If
+                        End Try
 
                     End If
                 End If

@@ -229,7 +229,9 @@ Partial Public Class MainMenu
                     ' If it gets to this point, too many malformed line errors exist.
                     If numMalformedLineErrors > maxMalformedLineErrors Then
                         ' This is thrown from inside a Catch block, so the sibling Catch clauses
-                        ' below do not wrap it and it leaves with its own message.
+                        ' below do not wrap it and it leaves with its own message, once the
+                        ' reader is closed.
+                        standardReader.Close()
                         Throw New ApplicationException("Too many malformed line errors. Maximum supported number is " & maxMalformedLineErrors & ".")
                     End If
 
@@ -447,9 +449,10 @@ Partial Public Class MainMenu
             ' Only the first line of the file is read. Each tab-separated value on it becomes one
             ' row holding only a Date.
             rowString = srm.ReadLine
-            Dim delims As String() = rowString.Split(vbTab)
+            Dim delims As String() = Split(rowString, vbTab)
             standardDataTable.Columns.Add("Date", GetType(String))
-            delims = rowString.Split(vbTab)
+            ' An empty file has no line and gives one empty value.
+            delims = Split(rowString, vbTab)
             ' lineCount is the number of values, so progress here moves per value rather than per
             ' line; 8 values move the bar 12.5 points each.
             lineCount = delims.Count
@@ -459,8 +462,9 @@ Partial Public Class MainMenu
                 numRecords += 1
                 InputFileForm.prgProcess.Value = 100 * numRecords / (lineCount)
                 ' The check runs after the add, so the 40,001st value is added before the import
-                ' stops.
+                ' stops, with the file closed.
                 If numRecords > maxRecords Then
+                    srm.Close()
                     Throw New ApplicationException("Too many records. Maximum supported number is " & maxRecords & ".")
                 End If
             Next
@@ -523,8 +527,8 @@ Partial Public Class MainMenu
                 End If
             End If
 
-            ' These hold values across rows and are never reset, so a cell that is empty in a kept
-            ' row leaves the previous row's value in place.
+            ' These are reset for each row, so a cell that is empty in a kept row leaves its field
+            ' empty, not holding the previous row's value.
             Dim DateCol1 As String = Nothing
             Dim FacilityCol1 As String = Nothing
             Dim TimeCol1 As String = Nothing
@@ -536,12 +540,16 @@ Partial Public Class MainMenu
 
             Try
                 For colCounter = 1 To totalNumberOfLines
+                    DateCol1 = Nothing
+                    FacilityCol1 = Nothing
+                    TimeCol1 = Nothing
+                    CountCol1 = Nothing
                     For rowCounter = 1 To FileInfo.ColumnCount
                         If (colCounter = 1) And (FileInfo.Header = "Yes") Then
                             If Not headerString = "" Then
-                                headerString = headerString & "," & objSheets.Cells(colCounter, rowCounter).Value.ToString
+                                headerString = headerString & "," & CStr(objSheets.Cells(colCounter, rowCounter).Value)
                             Else
-                                headerString = headerString & objSheets.Cells(colCounter, rowCounter).Value.ToString
+                                headerString = headerString & CStr(objSheets.Cells(colCounter, rowCounter).Value)
                             End If
                         Else
                             ' An empty cell sets LineCheck to "no", but any later non-empty cell

@@ -17,27 +17,27 @@ Partial Public Class MainMenu
         ' parses the date alone.
         If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" Then
 
-            ' A row is skipped only when both date and time are null.
+            ' A row with no date is skipped, as below; a row with no time is read by its date alone.
             For Each dr As DataRow In dTable.Rows
-                'First: see if there are no data for date or time
-                If Not (IsDBNull(dr("date")) And IsDBNull(dr("time"))) Then
+                'First: see if there are no data for date
+                If Not IsDBNull(dr("date")) Then
                     datePart = dr("date")
                     'Here we account for dates listed as (e.g.) 20080125 instead of 1/25/08.
                     'This non-standard format is used for certain types of analysis, so
                     'we account for it.
                     If datePart.Length = 8 Then
                         If IsNumeric(datePart) Then
-                            ' An eight-digit yyyymmdd value becomes mm/dd/yyyy, so 20080125
-                            ' becomes "01/25/2008". DateTime.Parse reads this with the current
-                            ' culture, so month-first order is needed for it to mean January 25.
-                            datePart = datePart.Substring(4, 2) & "/" & _
-                             datePart.Substring(6, 2) & "/" & _
-                                 datePart.Substring(0, 4)
+                            ' An eight-digit yyyymmdd value becomes yyyy-mm-dd, so 20080125
+                            ' becomes "2008-01-25", which DateTime.Parse reads as January 25 in
+                            ' every culture.
+                            datePart = datePart.Substring(0, 4) & "-" & _
+                             datePart.Substring(4, 2) & "-" & _
+                                 datePart.Substring(6, 2)
                         End If
                     End If
-                    timePart = dr("time")
+                    timePart = dr("time").ToString
                     tStamp = datePart & " " & timePart
-                    ' rowNum counts only rows that have a date or time, so the number logged in
+                    ' rowNum counts only rows that have a date, so the number logged in
                     ' errsTable is that count, not the row's index in dTable.
                     rowNum += 1
                     'This following attempts to parse the determined data and time of the sampling.
@@ -80,9 +80,9 @@ Partial Public Class MainMenu
                     datePart = dr("date")
                     If datePart.Length = 8 Then
                         If IsNumeric(datePart) Then
-                            datePart = datePart.Substring(4, 2) & "/" & _
-                             datePart.Substring(6, 2) & "/" & _
-                                 datePart.Substring(0, 4)
+                            datePart = datePart.Substring(0, 4) & "-" & _
+                             datePart.Substring(4, 2) & "-" & _
+                                 datePart.Substring(6, 2)
                         End If
                     End If
                     rowNum += 1
@@ -99,7 +99,7 @@ Partial Public Class MainMenu
                                                            maxNumErrs & ".")
                         End If
                     Catch ex As System.Exception
-                        Throw New ApplicationException("Unexpected error while processing " & tStamp & " ." & ex.Message)
+                        Throw New ApplicationException("Unexpected error while processing " & datePart & " ." & ex.Message)
                     End Try
                 End If
                 InputFileForm.prgProcess.Value = (100 * rowNum / totNumRows)
@@ -132,28 +132,34 @@ Partial Public Class MainMenu
             ' be slow.
             Application.DoEvents()
             objExcel = CreateObject("Excel.Application")
-            Application.DoEvents()
-            objWorkbook = objExcel.Workbooks.Open(aFileName)
-            Application.DoEvents()
-            objWorksheet = objWorkbook.Worksheets(1)
-            rowCount = objWorksheet.UsedRange.Rows.Count
-            colCount = objWorksheet.UsedRange.Columns.Count
+            Try
+                Application.DoEvents()
+                objWorkbook = objExcel.Workbooks.Open(aFileName)
+                Application.DoEvents()
+                objWorksheet = objWorkbook.Worksheets(1)
+                rowCount = objWorksheet.UsedRange.Rows.Count
+                colCount = objWorksheet.UsedRange.Columns.Count
 
-            FileInfo.ColumnCount = objWorksheet.UsedRange.Columns.Count
-
-            ' The workbook is closed without saving and released before Excel is quit, so no COM
-            ' reference keeps the Excel process alive.
-            If (Not (objWorkbook Is Nothing)) Then
-                objWorkbook.Close(False)
-                System.Runtime.InteropServices.Marshal.ReleaseComObject(objWorkbook)
-                objWorkbook = Nothing
-            End If
-            Application.DoEvents()
-            If (Not (objExcel Is Nothing)) Then
-                objExcel.Quit()
-                System.Runtime.InteropServices.Marshal.ReleaseComObject(objExcel)
-                objExcel = Nothing
-            End If
+                FileInfo.ColumnCount = objWorksheet.UsedRange.Columns.Count
+            Finally
+                ' The sheet and the workbook, closed without saving, are released before Excel is
+                ' quit, also after a failure, so no COM reference keeps the Excel process alive.
+                If (Not (objWorksheet Is Nothing)) Then
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(objWorksheet)
+                    objWorksheet = Nothing
+                End If
+                If (Not (objWorkbook Is Nothing)) Then
+                    objWorkbook.Close(False)
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(objWorkbook)
+                    objWorkbook = Nothing
+                End If
+                Application.DoEvents()
+                If (Not (objExcel Is Nothing)) Then
+                    objExcel.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(objExcel)
+                    objExcel = Nothing
+                End If
+            End Try
 
         Else
             ' Here the tab delimiter arrives as the text "vbTab", not a tab character, so it is
@@ -161,7 +167,7 @@ Partial Public Class MainMenu
             If delim = "vbTab" Or delim = "," Then
                 aLine = aReader.ReadLine
                 If delim = "vbTab" Then
-                    fields = aLine.Split(vbTab)
+                    fields = Split(aLine, vbTab)
                 Else
                     fields = Split(aLine, delim.ToString)
 
@@ -202,14 +208,17 @@ Partial Public Class MainMenu
             readFile = Nothing
             ' After the loop iCount equals the length of the last chunk read, so this checks its
             ' final character. A last line with no trailing line feed still counts as a row: "a"
-            ' LF "b" has one line feed and gives 2, and "a" LF "b" LF also gives 2.
-            If byteBuff(iCount - 1) <> vbLf Then
+            ' LF "b" has one line feed and gives 2, and "a" LF "b" LF also gives 2. An empty file
+            ' gives 0.
+            If iCount > 0 AndAlso byteBuff(iCount - 1) <> vbLf Then
                 rowCount += 1
             End If
             If rowCount Mod 10 = 0 Then
                 Application.DoEvents()
             End If
         End If
+        ' The first line is read only for text files; the reader is closed for every kind.
+        aReader.Close()
         FileInfo.RowCount = rowCount
         FileInfo.ColumnCount = colCount
         GetRowCount = rowCount
@@ -401,8 +410,11 @@ Partial Public Class MainMenu
             localStreamVar = OpenFileDialog1.OpenFile()
         Catch ex As System.IO.IOException
             AnlyUtil.MyMsgBox("There was a problem opening your file: " + ex.Message.ToString)
+            ' The caller returns to the main screen instead of taking the file as its input.
+            Throw
         Catch ex As System.Exception
             AnlyUtil.MyMsgBox("There was a problem with the File Picker:" + ex.Message)
+            Throw
         Finally
             If Not (localStreamVar Is Nothing) Then
                 localStreamVar.Close()
@@ -467,7 +479,7 @@ Partial Public Class MainMenu
         Dim thisDir() As String
         If Not objReader Is Nothing Then
             TextLine = objReader.ReadLine() 'Read the first line of data (may contain hdrs).
-            thisDir = TextLine.Split(vbTab)
+            thisDir = Split(TextLine, vbTab)
             'set the count of delimiters= number of columns
             countOfCharInLine = thisDir.Count
             objReader.Close()

@@ -26,7 +26,7 @@ Public Class MngThresh
     End Sub
 
     ''' <summary>
-    ''' The -1 for facIntPos makes canCreate return False. dateFacs is not set here.
+    ''' dateFacs is not set here.
     ''' </summary>
     Public Sub New()
         w = 0
@@ -36,8 +36,8 @@ Public Class MngThresh
     End Sub
 
     ''' <summary>
-    ''' Returns False when pw is below 1, when algo is Refresh or Continuous, or when facIntPos is
-    ''' negative. An instance built with New() therefore always fails here.
+    ''' Returns False when pw is below 1, when palgo is Refresh or Continuous, or when pfacIntpos
+    ''' is negative.
     ''' </summary>
     Public Function canCreate(ByVal pw As Integer, ByVal palgo As String, _
                               ByVal pfullfilename As String, _
@@ -45,9 +45,9 @@ Public Class MngThresh
         Dim ret As Boolean = True
         If pw < 1 Then ret = False
         'can we apply threshold to this data type?
-        If algo = "Refresh" Or algo = "Continuous" Then ret = False
+        If palgo = "Refresh" Or palgo = "Continuous" Then ret = False
         'have we read the file yet?
-        If facIntPos < 0 Then ret = False
+        If pfacIntpos < 0 Then ret = False
         Return ret
     End Function
 
@@ -140,8 +140,11 @@ Public Class MngThresh
         cmdUpd.Parameters.AddWithValue("@stdDev", calcInfo.stdDev1)
         cmdUpd.Parameters.AddWithValue("@minRecurr", calcInfo.minRecurr)
         cmdUpd.Parameters.AddWithValue("@thresh", calcInfo.thresh)
-        cmdUpd.ExecuteNonQuery()
-        cnSql.Close()
+        Try
+            cmdUpd.ExecuteNonQuery()
+        Finally
+            cnSql.Close()
+        End Try
     End Sub
 
     Public Sub calcPercFillAlarms(ByVal pPerc As Double, ByVal prgUI As ProgressBar)

@@ -131,7 +131,7 @@ Partial Class Report
         Me.txtFileStatus.ScrollBars = System.Windows.Forms.ScrollBars.Horizontal
         Me.txtFileStatus.Size = New System.Drawing.Size(262, 20)
         Me.txtFileStatus.TabIndex = 6
-        Me.txtFileStatus.Tag = "LkAccess lblNameFileLocation"
+        Me.txtFileStatus.Tag = "LkAccess lblNameFileStatus"
         '
         'Report
         '

@@ -122,6 +122,8 @@ Public Class Report
         If (result = System.Windows.Forms.DialogResult.OK) Then
             handleFolderOK()
         Else
+            RdThreshFac.Close()
+            cn.Close()
             MainAlarm.allChkCheckEnable()
             Exit Sub
         End If
@@ -141,6 +143,8 @@ Public Class Report
         spec = choiceSpec()
         Dim fi As FileInfo
         Dim urlFac As String
+        Dim sw As StreamWriter = Nothing
+        Dim RdOb1 As SqlCeDataReader = Nothing
 
         Try
 
@@ -161,13 +165,11 @@ Public Class Report
                 End If
 
                 ' create the file
-                Dim sw As StreamWriter
                 ' CreateText replaces any file already there with the same name.
                 sw = File.CreateText(fullStr)
 
                 ' write out the threshold parameter info
                 Cmd1.Parameters.Item("@fac").Value = fac
-                Dim RdOb1 As SqlCeDataReader
                 RdOb1 = Cmd1.ExecuteReader
                 ' The row is read without checking; fac came from threshFacs, so a matching row is
                 ' expected.
@@ -223,7 +225,11 @@ Public Class Report
             Exit Sub
 
         Finally
-            ' These readers were also closed on the success path, so Close may run twice here.
+            ' These were also closed on the success path, so Close may run twice here. After a
+            ' failure they close the unit's file and readers.
+            If sw IsNot Nothing Then sw.Close()
+            If RdOb1 IsNot Nothing Then RdOb1.Close()
+            If RdAlrmDate IsNot Nothing Then RdAlrmDate.Close()
             RdTFC.Close()
             RdThreshFac.Close()
             cn.Close()
@@ -290,7 +296,7 @@ lblNameFileStatus.HelpRequested, txtFileLocation.HelpRequested, txtFileStatus.He
         ' The dictionary is built before InitializeComponent, so it already exists if setDesc runs
         ' during setup.
         nxtCtlDict = New Dictionary(Of String, String) From _
-   {{"lblNameFileLocation", "lblNameFileLocation"}, {"lblNameFileStatus", "lblNameFileStatus"}, {"txtFileLocation", "lblNameFileLocation"}, {"txtFileStatus", "lblNameFileLocation"}}
+   {{"lblNameFileLocation", "lblNameFileLocation"}, {"lblNameFileStatus", "lblNameFileStatus"}, {"txtFileLocation", "lblNameFileLocation"}, {"txtFileStatus", "lblNameFileStatus"}}
 
         ' This call is required by the designer.
         InitializeComponent()
@@ -298,10 +304,9 @@ lblNameFileStatus.HelpRequested, txtFileLocation.HelpRequested, txtFileStatus.He
 
         lblNameFileLocation.AccessibleDescription = getHelpStr(lblNameFileLocation.Name)
         lblNameFileStatus.AccessibleDescription = getHelpStr(lblNameFileStatus.Name)
-        ' Both text boxes take the file location label's help string, matching their entries in
-        ' nxtCtlDict.
+        ' Each text box takes its label's help string, matching their entries in nxtCtlDict.
         txtFileLocation.AccessibleDescription = getHelpStr(lblNameFileLocation.Name)
-        txtFileStatus.AccessibleDescription = getHelpStr(lblNameFileLocation.Name)
+        txtFileStatus.AccessibleDescription = getHelpStr(lblNameFileStatus.Name)
 
     End Sub
 End Class

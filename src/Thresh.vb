@@ -100,10 +100,9 @@ Public Class Thresh
         'Display table
 
         Dim varDatesTA As New AlarmThreshDataSet2TableAdapters.rtpDateFacsTableAdapter
-        ' This rebinds the grid to a freshly fetched table. The grid then no longer reads through
-        ' RtpDateFacsBindingSource, so that source's fac filter does not apply to it.
-        Dim varDatesTab As AlarmThreshDataSet2.rtpDateFacsDataTable = varDatesTA.GetData
-        Me.DataGridView1.DataSource = varDatesTab
+        ' The table is fetched afresh into the dataset, so the grid still reads through
+        ' RtpDateFacsBindingSource and its fac filter.
+        varDatesTA.Fill(Me.AlarmThreshDataSet2.rtpDateFacs)
     End Sub
 
 
@@ -150,8 +149,7 @@ errhandler:
     Private Sub setFormDesc() Handles Me.VisibleChanged
         Try
             Dim rtpAdapt As New AlarmThreshDataSet2TableAdapters.rtpDateFacsTableAdapter
-            Dim rtpDate As AlarmThreshDataSet2.rtpDateFacsDataTable = rtpAdapt.GetData
-            Me.DataGridView1.DataSource = rtpDate
+            rtpAdapt.Fill(Me.AlarmThreshDataSet2.rtpDateFacs)
 
             setDesc(Me.Name)
             'Scan Form
@@ -232,9 +230,9 @@ errhandler:
     End Sub
 
     ''' <summary>
-    ''' Typing in the box only locks the other two boxes and waits for Update. Scrolling only copies
-    ''' the trackbar value into the box, because handlePercChange(False) returns at once. The
-    ''' recalculation runs on MouseUp.
+    ''' Typing in the box only locks the other two boxes and waits for Update. Dragging only copies
+    ''' the trackbar value into the box, and the recalculation runs on MouseUp. A move by keyboard,
+    ''' with no mouse button down, recalculates at once.
     ''' </summary>
     Private Sub handlePerc(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBPerc.TextChanged, trkPerc.Scroll
         On Error GoTo errhandler
@@ -244,7 +242,7 @@ errhandler:
             enOrDisableBoxen(Me.txtBPerc, True)
         Else
             AnlyUtil.syncText(sender, Me.txtBPerc, trkPerc, Decimal.One)
-            handlePercChange(False)
+            handlePercChange(Control.MouseButtons = MouseButtons.None)
         End If
 
 finishUp:
@@ -285,7 +283,7 @@ errhandler:
         SuspendEvents = True
         If Not (sender.GetType.ToString.Contains("TextBox")) Then
             AnlyUtil.syncText(sender, Me.txtBStdDev, trkStdDev, AnlyUtil.StdDevScale)
-            handleStdDevChange(False)
+            handleStdDevChange(Control.MouseButtons = MouseButtons.None)
         Else
             enOrDisableBoxen(Me.txtBStdDev, True)
         End If
@@ -330,7 +328,7 @@ errhandler:
         SuspendEvents = True
         If Not (sender.GetType.ToString.Contains("TextBox")) Then
             AnlyUtil.syncText(sender, Me.txtBRecurrence, trkRecurrence, Decimal.One)
-            handleRecChange(False)
+            handleRecChange(Control.MouseButtons = MouseButtons.None)
         Else
             enOrDisableBoxen(Me.txtBRecurrence, True)
         End If

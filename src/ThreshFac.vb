@@ -289,7 +289,8 @@ L1:
     ''' <summary>
     ''' The sender's type decides the path. Typing leaves only this box enabled, which is what
     ''' changedTxtBox and isTracking rely on. Dragging only copies the trackbar value into the box;
-    ''' the calculation waits for MouseUp.
+    ''' the calculation waits for MouseUp. A move by keyboard, with no mouse button down,
+    ''' calculates at once.
     ''' </summary>
     Private Sub handleRec(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtBRecurrence.TextChanged, trkRecurrence.Scroll
         'txtBRecurrence.TextChanged handler
@@ -307,7 +308,7 @@ L1:
             ' as typed into.
             AnlyUtil.syncText(sender, txtBRecurrence, trkRecurrence, 1)
 
-            handleRecChange(False)
+            handleRecChange(Control.MouseButtons = MouseButtons.None)
         End If
 
 
@@ -367,7 +368,7 @@ L1:
         Else
             AnlyUtil.syncText(sender, txtBPerc, trkPerc, 1)
 
-            handlePercChange(False)
+            handlePercChange(Control.MouseButtons = MouseButtons.None)
         End If
 L0:
         SuspendEvents = False
@@ -427,7 +428,7 @@ L1:
 
             ' The standard deviation pair converts with StdDevScale where the other pairs use 1.
             AnlyUtil.syncText(sender, txtBStdDev, trkStdDev, AnlyUtil.StdDevScale)
-            handleStdDevChange(False)
+            handleStdDevChange(Control.MouseButtons = MouseButtons.None)
         End If
 L0:
         SuspendEvents = False
@@ -439,6 +440,7 @@ L1:
 
 
     Private Sub BindingNavigatorMovePreviousItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorMovePreviousItem.Click
+        Me.Validate()
         ThreshFacsBindingSource.EndEdit()
         TableAdapterManager.UpdateAll(Me.AlarmThreshDataSet2)
 

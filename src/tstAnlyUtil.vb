@@ -109,8 +109,9 @@ Public Class tstAnlyUtil
         Catch ex As Exception
             MsgBox("Problem in calcThresh check: " + ex.Message)
         End Try
-        ' This runs whether or not the Try finished, so cxx reads 0 when the check stopped early.
-        Dim dd As String = "Done calcThresh check: minRecurr5 thresh is " + CStr(cxx) + " minrecurr3=" + CStr(mRec2.thresh)
+        ' This runs whether or not the Try finished, so cxx, and mRec2's thresh when it was not
+        ' reached, read 0 when the check stopped early.
+        Dim dd As String = "Done calcThresh check: minRecurr5 thresh is " + CStr(cxx) + " minrecurr3=" + CStr(If(mRec2 Is Nothing, 0, mRec2.thresh))
         MsgBox(dd)
     End Sub
 

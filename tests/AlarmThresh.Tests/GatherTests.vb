@@ -129,11 +129,16 @@ Public Class GatherTests
                 table.Columns.Add("Time", GetType(String))
                 table.Rows.Add("20080125", "13:30")
                 table.Rows.Add("not a date", "10:00")
+                table.Rows.Add("1/6/2023", DBNull.Value)
+                table.Rows.Add(DBNull.Value, "11:00")
                 MainMenu.FileInfo = New FileInfo With {.TimePosition = "2", .CountPosition = "none"}
                 menu.FormatDateTimeFields(table)
                 Assert.False(table.Columns.Contains("Time"))
                 Assert.Equal(#1/25/2008 1:30:00 PM#, CDate(table.Rows(0)("Date")))
                 Assert.Equal("not a date 10:00", MainMenu.errsTable.Rows(0)(1))
+                Assert.Equal(#1/6/2023#, CDate(table.Rows(2)("Date")))
+                Assert.True(IsDBNull(table.Rows(3)("Date")))
+                Assert.Equal(1, MainMenu.errsTable.Rows.Count)
                 table = New DataTable
                 table.Columns.Add("Date", GetType(String))
                 table.Rows.Add("3/4/2023")

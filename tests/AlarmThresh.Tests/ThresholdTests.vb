@@ -27,6 +27,12 @@ Public Class ThresholdTests
                 form.txtBPerc.Text = "eighty"
                 form.uxUpdateButton.PerformClick()
                 Assert.Contains("Invalid format: must be a number.", Messages)
+                ' A trackbar moved by keyboard recalculates, and the grid keeps to the shown unit.
+                Sql("INSERT INTO rtpDateFacs (alrmDate, fac) VALUES (@p0, 'Other')", E1)
+                form.trkPerc.Value = 95
+                GetType(TrackBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.trkPerc, {EventArgs.Empty})
+                Assert.Equal("3", form.txtBThresh.Text)
+                Assert.Equal({E5}, form.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value))
             End Sub)
     End Sub
 
@@ -52,6 +58,17 @@ Public Class ThresholdTests
                     Assert.Equal({F2}, browse.RtpDateFacsDataGridView.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value))
                     Assert.Equal("1", browse.uxAlarmCount.Text)
                 End Using
+                ' Cancel at the slow-processing prompt keeps the thresholds there were.
+                Dim many As New AlarmThreshDataSet2.alrmDateFacsDataTable
+                For i As Integer = 0 To MainMenu.SlowRecNum
+                    many.AddalrmDateFacsRow(E1.AddMinutes(i), "A")
+                Next
+                MainMenu.DateFacs = many
+                main.anlyTypeForm.cmbScan.SelectedItem = "2"
+                Answer = "Cancel"
+                ClickStep(main, "chkThresh_Click")
+                Assert.Contains("Returning to Set Analysis Type", Messages)
+                Assert.Equal({F2}, Dates("B"))
             End Sub)
     End Sub
 
