@@ -42,6 +42,8 @@ Partial Public Class MainMenu
                     rowNum += 1
                     'This following attempts to parse the determined data and time of the sampling.
                     Try
+                        ' A time with an empty date would be read as today's; it is a bad stamp.
+                        If datePart.Trim = "" Then Throw New FormatException()
                         dateOnly = DateTime.Parse(tStamp)
                         ' The combined date and time goes back into the date column, which is what
                         ' lets the Time column be dropped after the loop.

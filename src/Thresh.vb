@@ -232,7 +232,7 @@ errhandler:
     ''' <summary>
     ''' Typing in the box only locks the other two boxes and waits for Update. Dragging only copies
     ''' the trackbar value into the box, and the recalculation runs on MouseUp. A move by keyboard,
-    ''' with no mouse button down, recalculates at once.
+    ''' on the focused trackbar with no mouse button down, recalculates at once.
     ''' </summary>
     Private Sub handlePerc(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBPerc.TextChanged, trkPerc.Scroll
         On Error GoTo errhandler
@@ -242,7 +242,7 @@ errhandler:
             enOrDisableBoxen(Me.txtBPerc, True)
         Else
             AnlyUtil.syncText(sender, Me.txtBPerc, trkPerc, Decimal.One)
-            handlePercChange(Control.MouseButtons = MouseButtons.None)
+            handlePercChange(Control.MouseButtons = MouseButtons.None AndAlso sender.Focused)
         End If
 
 finishUp:
@@ -283,7 +283,7 @@ errhandler:
         SuspendEvents = True
         If Not (sender.GetType.ToString.Contains("TextBox")) Then
             AnlyUtil.syncText(sender, Me.txtBStdDev, trkStdDev, AnlyUtil.StdDevScale)
-            handleStdDevChange(Control.MouseButtons = MouseButtons.None)
+            handleStdDevChange(Control.MouseButtons = MouseButtons.None AndAlso sender.Focused)
         Else
             enOrDisableBoxen(Me.txtBStdDev, True)
         End If
@@ -328,7 +328,7 @@ errhandler:
         SuspendEvents = True
         If Not (sender.GetType.ToString.Contains("TextBox")) Then
             AnlyUtil.syncText(sender, Me.txtBRecurrence, trkRecurrence, Decimal.One)
-            handleRecChange(Control.MouseButtons = MouseButtons.None)
+            handleRecChange(Control.MouseButtons = MouseButtons.None AndAlso sender.Focused)
         Else
             enOrDisableBoxen(Me.txtBRecurrence, True)
         End If

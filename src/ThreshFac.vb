@@ -289,8 +289,8 @@ L1:
     ''' <summary>
     ''' The sender's type decides the path. Typing leaves only this box enabled, which is what
     ''' changedTxtBox and isTracking rely on. Dragging only copies the trackbar value into the box;
-    ''' the calculation waits for MouseUp. A move by keyboard, with no mouse button down,
-    ''' calculates at once.
+    ''' the calculation waits for MouseUp. A move by keyboard, on the focused
+    ''' trackbar with no mouse button down, calculates at once.
     ''' </summary>
     Private Sub handleRec(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtBRecurrence.TextChanged, trkRecurrence.Scroll
         'txtBRecurrence.TextChanged handler
@@ -308,7 +308,7 @@ L1:
             ' as typed into.
             AnlyUtil.syncText(sender, txtBRecurrence, trkRecurrence, 1)
 
-            handleRecChange(Control.MouseButtons = MouseButtons.None)
+            handleRecChange(Control.MouseButtons = MouseButtons.None AndAlso sender.Focused)
         End If
 
 
@@ -368,7 +368,7 @@ L1:
         Else
             AnlyUtil.syncText(sender, txtBPerc, trkPerc, 1)
 
-            handlePercChange(Control.MouseButtons = MouseButtons.None)
+            handlePercChange(Control.MouseButtons = MouseButtons.None AndAlso sender.Focused)
         End If
 L0:
         SuspendEvents = False
@@ -428,7 +428,7 @@ L1:
 
             ' The standard deviation pair converts with StdDevScale where the other pairs use 1.
             AnlyUtil.syncText(sender, txtBStdDev, trkStdDev, AnlyUtil.StdDevScale)
-            handleStdDevChange(Control.MouseButtons = MouseButtons.None)
+            handleStdDevChange(Control.MouseButtons = MouseButtons.None AndAlso sender.Focused)
         End If
 L0:
         SuspendEvents = False

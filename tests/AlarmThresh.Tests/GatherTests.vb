@@ -131,6 +131,7 @@ Public Class GatherTests
                 table.Rows.Add("not a date", "10:00")
                 table.Rows.Add("1/6/2023", DBNull.Value)
                 table.Rows.Add(DBNull.Value, "11:00")
+                table.Rows.Add("", "12:00")
                 MainMenu.FileInfo = New FileInfo With {.TimePosition = "2", .CountPosition = "none"}
                 menu.FormatDateTimeFields(table)
                 Assert.False(table.Columns.Contains("Time"))
@@ -138,7 +139,8 @@ Public Class GatherTests
                 Assert.Equal("not a date 10:00", MainMenu.errsTable.Rows(0)(1))
                 Assert.Equal(#1/6/2023#, CDate(table.Rows(2)("Date")))
                 Assert.True(IsDBNull(table.Rows(3)("Date")))
-                Assert.Equal(1, MainMenu.errsTable.Rows.Count)
+                Assert.Equal(" 12:00", MainMenu.errsTable.Rows(1)(1))
+                Assert.Equal(2, MainMenu.errsTable.Rows.Count)
                 table = New DataTable
                 table.Columns.Add("Date", GetType(String))
                 table.Rows.Add("3/4/2023")

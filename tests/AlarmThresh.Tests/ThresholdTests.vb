@@ -17,6 +17,7 @@ Public Class ThresholdTests
                 ClickStep(main, "chkThresh_Click")
                 Dim form = main.threshForm
                 Assert.Same(form, main.currForm)
+                Assert.Empty(Messages)
                 Assert.Equal("3", form.txtBThresh.Text)
                 Assert.Equal({E5}, Dates(AnlyUtil.noFacStrFlag))
                 form.txtBPerc.Text = "80"
@@ -29,6 +30,7 @@ Public Class ThresholdTests
                 Assert.Contains("Invalid format: must be a number.", Messages)
                 ' A trackbar moved by keyboard recalculates, and the grid keeps to the shown unit.
                 Sql("INSERT INTO rtpDateFacs (alrmDate, fac) VALUES (@p0, 'Other')", E1)
+                form.trkPerc.Focus()
                 form.trkPerc.Value = 95
                 GetType(TrackBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.trkPerc, {EventArgs.Empty})
                 Assert.Equal("3", form.txtBThresh.Text)
