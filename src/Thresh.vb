@@ -99,10 +99,9 @@ Public Class Thresh
         Me.txtBAlarmNum.Text = Acnt
         'Display table
 
-        Dim varDatesTA As New AlarmThreshDataSet2TableAdapters.rtpDateFacsTableAdapter
         ' The table is fetched afresh into the dataset, so the grid still reads through
         ' RtpDateFacsBindingSource and its fac filter.
-        varDatesTA.Fill(Me.AlarmThreshDataSet2.rtpDateFacs)
+        Me.RtpDateFacsTableAdapter.Fill(Me.AlarmThreshDataSet2.rtpDateFacs)
     End Sub
 
 
@@ -148,8 +147,7 @@ errhandler:
     ''' </summary>
     Private Sub setFormDesc() Handles Me.VisibleChanged
         Try
-            Dim rtpAdapt As New AlarmThreshDataSet2TableAdapters.rtpDateFacsTableAdapter
-            rtpAdapt.Fill(Me.AlarmThreshDataSet2.rtpDateFacs)
+            Me.RtpDateFacsTableAdapter.Fill(Me.AlarmThreshDataSet2.rtpDateFacs)
 
             setDesc(Me.Name)
             'Scan Form
