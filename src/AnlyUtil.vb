@@ -259,6 +259,14 @@ Public Class AnlyUtil
 
     End Sub
 
+    ''' <summary>
+    ''' True when a trackbar's Scroll comes from a key: no mouse button is down and the trackbar has
+    ''' the focus. Mono also raises Scroll when code sets a trackbar, which is never focused then.
+    ''' </summary>
+    Public Shared Function movedByKey(ByVal trk As Control) As Boolean
+        Return Control.MouseButtons = MouseButtons.None AndAlso trk.Focused
+    End Function
+
     Public Shared Sub syncText(ByVal sender As Object, ByVal txtbox As TextBox, ByVal trk As TrackBar, ByVal stdevScale As Decimal)
         Dim senderClass As String = sender.GetType().ToString
 

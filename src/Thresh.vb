@@ -240,7 +240,7 @@ errhandler:
             enOrDisableBoxen(Me.txtBPerc, True)
         Else
             AnlyUtil.syncText(sender, Me.txtBPerc, trkPerc, Decimal.One)
-            handlePercChange(Control.MouseButtons = MouseButtons.None AndAlso sender.Focused)
+            handlePercChange(AnlyUtil.movedByKey(sender))
         End If
 
 finishUp:
@@ -281,7 +281,7 @@ errhandler:
         SuspendEvents = True
         If Not (sender.GetType.ToString.Contains("TextBox")) Then
             AnlyUtil.syncText(sender, Me.txtBStdDev, trkStdDev, AnlyUtil.StdDevScale)
-            handleStdDevChange(Control.MouseButtons = MouseButtons.None AndAlso sender.Focused)
+            handleStdDevChange(AnlyUtil.movedByKey(sender))
         Else
             enOrDisableBoxen(Me.txtBStdDev, True)
         End If
@@ -326,7 +326,7 @@ errhandler:
         SuspendEvents = True
         If Not (sender.GetType.ToString.Contains("TextBox")) Then
             AnlyUtil.syncText(sender, Me.txtBRecurrence, trkRecurrence, Decimal.One)
-            handleRecChange(Control.MouseButtons = MouseButtons.None AndAlso sender.Focused)
+            handleRecChange(AnlyUtil.movedByKey(sender))
         Else
             enOrDisableBoxen(Me.txtBRecurrence, True)
         End If

@@ -308,7 +308,7 @@ L1:
             ' as typed into.
             AnlyUtil.syncText(sender, txtBRecurrence, trkRecurrence, 1)
 
-            handleRecChange(Control.MouseButtons = MouseButtons.None AndAlso sender.Focused)
+            handleRecChange(AnlyUtil.movedByKey(sender))
         End If
 
 
@@ -368,7 +368,7 @@ L1:
         Else
             AnlyUtil.syncText(sender, txtBPerc, trkPerc, 1)
 
-            handlePercChange(Control.MouseButtons = MouseButtons.None AndAlso sender.Focused)
+            handlePercChange(AnlyUtil.movedByKey(sender))
         End If
 L0:
         SuspendEvents = False
@@ -428,7 +428,7 @@ L1:
 
             ' The standard deviation pair converts with StdDevScale where the other pairs use 1.
             AnlyUtil.syncText(sender, txtBStdDev, trkStdDev, AnlyUtil.StdDevScale)
-            handleStdDevChange(Control.MouseButtons = MouseButtons.None AndAlso sender.Focused)
+            handleStdDevChange(AnlyUtil.movedByKey(sender))
         End If
 L0:
         SuspendEvents = False
