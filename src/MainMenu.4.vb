@@ -395,6 +395,7 @@ Partial Public Class MainMenu
                                 timeVal = Nothing
                                 facVal = Nothing
                                 countVal = Nothing
+                                charAlpha = "yes"
                                 For colCount = 1 To FileInfo.ColumnCount
                                     'if there are no characters in the dataset
                                     If (recCount = 1 And FileInfo.Header = "Yes") Then
@@ -404,11 +405,8 @@ Partial Public Class MainMenu
                                             headerField = headerField + CStr(oSheet.Cells(recCount, colCount).Value)
                                         End If
                                     Else
-                                        ' charAlpha is overwritten by every cell in the row, so only
-                                        ' the last column (ColumnCount) decides whether the row is
-                                        ' kept. With 4 columns, a row whose column 4 is empty is
-                                        ' dropped even if columns 1 to 3 are filled. A row with an
-                                        ' empty column 2 but a filled column 4 is added.
+                                        ' An empty cell in any column of the row sets charAlpha to
+                                        ' "no", so the row is left out.
                                         If oSheet.Cells(recCount, colCount).Value Is Nothing Then
                                             charAlpha = "no"
                                         Else
@@ -434,16 +432,13 @@ Partial Public Class MainMenu
                                             ElseIf String.Equals(colCount.ToString, FileInfo.CountPosition) Then
                                                 countVal = oSheet.Cells(recCount, colCount).Value
                                             End If
-                                            ' A filled cell resets the flag, so one empty cell earlier
-                                            ' in the row does not cause the row to be skipped.
-                                            charAlpha = "yes"
                                         End If
                                     End If
                                 Next
                                 If (recCount = 1 And FileInfo.Header = "Yes") Then
                                     ' do nothing
                                 Else
-                                    ' Rows whose last column is empty are left out.
+                                    ' Rows with an empty cell are left out.
                                     If charAlpha <> "no" Then
                                         If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" And FileInfo.FacilityPosition <> "0" And FileInfo.FacilityPosition <> "none" And FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
                                             temp_table.Rows.Add(dateVal, timeVal, facVal, countVal)

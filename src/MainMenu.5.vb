@@ -544,6 +544,7 @@ Partial Public Class MainMenu
                     FacilityCol1 = Nothing
                     TimeCol1 = Nothing
                     CountCol1 = Nothing
+                    LineCheck = "yes"
                     For rowCounter = 1 To FileInfo.ColumnCount
                         If (colCounter = 1) And (FileInfo.Header = "Yes") Then
                             If Not headerString = "" Then
@@ -552,9 +553,8 @@ Partial Public Class MainMenu
                                 headerString = headerString & CStr(objSheets.Cells(colCounter, rowCounter).Value)
                             End If
                         Else
-                            ' An empty cell sets LineCheck to "no", but any later non-empty cell
-                            ' in the same row sets it back to "yes". A row is therefore skipped
-                            ' only when the last cell read in it is empty.
+                            ' An empty cell in any column sets LineCheck to "no", so the row is
+                            ' skipped.
                             If objSheets.Cells(colCounter, rowCounter).Value Is Nothing Then
                                 LineCheck = "no"
                             Else
@@ -588,7 +588,6 @@ Partial Public Class MainMenu
                                         End If
                                     End If
                                 End If
-                                LineCheck = "yes"
                             End If
                         End If
                     Next
