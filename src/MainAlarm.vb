@@ -188,9 +188,9 @@ Public Class MainAlarm
 
     Private Sub chkThresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkThresh.Enter, chkThresh.Click
 
-        Dim cntrNot20Val As Integer
-        Dim strScanWindow As String
-        Dim tableName As String
+        Dim scanWindow As Integer
+        Dim fullFileName As String
+        Dim facPosition As String
         Dim resetKey As String
         If anlyTypeForm.cmbReset.SelectedItem = "" Or anlyTypeForm.cmbScan.SelectedItem = "" Then
 
@@ -203,27 +203,27 @@ Public Class MainAlarm
                 allChkCheckEnable()
             Else
                 If anlyTypeForm.cmbScan.SelectedItem Is Nothing Then
-                    cntrNot20Val = 0
+                    scanWindow = 0
                 Else
-                    cntrNot20Val = CInt(anlyTypeForm.cmbScan.SelectedItem.ToString)
+                    scanWindow = CInt(anlyTypeForm.cmbScan.SelectedItem.ToString)
                 End If
                 If anlyTypeForm.cmbReset.SelectedItem Is Nothing Then
                     resetKey = ""
                 Else
                     resetKey = anlyTypeForm.cmbReset.SelectedItem.ToString
                 End If
-                strScanWindow = MainMenu.FileInfo.FullFileName
-                tableName = MainMenu.FileInfo.FacilityPosition
-                Dim thinValue As Integer = 0
+                fullFileName = MainMenu.FileInfo.FullFileName
+                facPosition = MainMenu.FileInfo.FacilityPosition
+                Dim facIntPos As Integer = 0
                 ' FacilityPosition of "" or "none" means 0; any other value must be an integer or
                 ' CInt throws.
-                If tableName <> "" And tableName <> "none" Then
-                    thinValue = CInt(tableName)
+                If facPosition <> "" And facPosition <> "none" Then
+                    facIntPos = CInt(facPosition)
                 End If
-                Dim closeEnough As Boolean = thrshMng.closeEnough(cntrNot20Val, resetKey, strScanWindow, thinValue)
+                Dim closeEnough As Boolean = thrshMng.closeEnough(scanWindow, resetKey, fullFileName, facIntPos)
                 ' Recalculate only when the settings differ from the current manager and both scan
                 ' and reset are set; otherwise the existing results are reused.
-                If Not closeEnough And cntrNot20Val <> 0 And resetKey <> "" Then
+                If Not closeEnough And scanWindow <> 0 And resetKey <> "" Then
                     Me.Cursor = Cursors.WaitCursor
                     If MainMenu.DateFacs.Count > MainMenu.SlowRecNum Then
                         Dim msg As String = "Number of dates, " & CStr(MainMenu.DateFacs.Count) & "," & vbCrLf & "is greater than the number where processing slows, " & MainMenu.SlowRecNum & vbCrLf & "Do you want to continue?"
@@ -238,7 +238,7 @@ Public Class MainAlarm
                     ' The manager and tables change only once the user goes on, so Cancel keeps
                     ' the results there were. Tables are cleared before the new fill so old and
                     ' new results never mix.
-                    thrshMng = New MngThresh(cntrNot20Val, resetKey, strScanWindow, thinValue)
+                    thrshMng = New MngThresh(scanWindow, resetKey, fullFileName, facIntPos)
                     thrshMng.clearTables()
                     thrshMng.fillCalcs()
                     thrshMng.calcPerc95FillAlarms(gatherForm.prgProcess)

@@ -13,12 +13,8 @@ Partial Public Class MainMenu
     Sub DisplaySubsetLines(ByVal aFileName, ByVal delimVal)
         Dim re As StreamReader
         Dim reader As StreamReader
-        Dim j As Integer = 0
-        Dim get_Row As Integer = 0
-        Dim cols_Column As Integer
-        Dim test As String = "yes"
-        Dim z As Integer = 0
-        Dim d As Integer = 0
+        Dim rowCount As Integer = 0
+        Dim colIndex As Integer
         Dim skip As Integer = 0
         Dim maxLines As Integer
         ' This local table hides the shared field; it is only published to MainMenu.parseTable
@@ -36,7 +32,6 @@ Partial Public Class MainMenu
             Try
                 re = File.OpenText(aFileName)
                 Dim createColumn As String = Nothing
-                Dim getLine As String = Nothing
                 Dim clms() As String = Nothing
                 ' Columns are named "1", "2", … up to ColumnCount. A line with more fields than
                 ' that throws, and the Catch shows "Could not parse file."
@@ -45,8 +40,8 @@ Partial Public Class MainMenu
                     parseTable.Columns.Add(createColumn, GetType(System.String))
                     createColumn = Nothing
                 Next
-                Do While re.Peek <> -1 And get_Row < maxLines
-                    '1. Check delimiter
+                Do While re.Peek <> -1 And rowCount < maxLines
+                    'Check delimiter
                     If FileInfo.Delimiter.Contains("Comma") Then
                         Dim str As String = re.ReadLine
                         clms = str.Split(CChar(delimVal))
@@ -60,13 +55,13 @@ Partial Public Class MainMenu
                             Exit Sub
                         End If
                     End If
-                    get_Row = get_Row + 1
+                    rowCount = rowCount + 1
                     Dim r As DataRow = parseTable.NewRow()
-                    For cols_Column = 0 To clms.Length - 1
-                        r(cols_Column) = clms(cols_Column).ToString
-                    Next cols_Column
+                    For colIndex = 0 To clms.Length - 1
+                        r(colIndex) = clms(colIndex).ToString
+                    Next colIndex
                     ' For example, row 3 of 5 gives 60.
-                    MainAlarm.gatherForm.prgProcess.Value = CInt(100 * get_Row / maxLines)
+                    MainAlarm.gatherForm.prgProcess.Value = CInt(100 * rowCount / maxLines)
                     parseTable.Rows.Add(r)
                 Loop
             Catch ex As Exception
@@ -90,7 +85,6 @@ Partial Public Class MainMenu
                 Dim word As String
                 parseTable.Columns.Add("Date", GetType(System.String))
 
-                firstLine = rawFirstLine.Split(vbTab)
                 For Each word In firstLine
                     If count < maxLines Then
                         parseTable.Rows.Add(word.ToString)
@@ -112,13 +106,12 @@ Partial Public Class MainMenu
                 End If
             End Try
         ElseIf FileInfo.Delimiter.Contains("Excel") Then
-            Dim excelFile As Object
-            excelFile = CreateObject("Excel.Application")
-            Dim excelFile2 As Object = excelFile.Workbooks.Open(aFileName)
-            Dim excelRange As Object
-            excelRange = excelFile2.Worksheets(1)
+            Dim excelApp As Object
+            excelApp = CreateObject("Excel.Application")
+            Dim excelBook As Object = excelApp.Workbooks.Open(aFileName)
+            Dim excelSheet As Object
+            excelSheet = excelBook.Worksheets(1)
             Dim headName As String = Nothing
-            Dim clms() As String = Nothing
             For i As Integer = 1 To FileInfo.ColumnCount
                 headName = headName & (i).ToString
                 parseTable.Columns.Add(headName, GetType(System.String))
@@ -129,22 +122,16 @@ Partial Public Class MainMenu
             If FileInfo.RowCount < maxLines Then
                 maxLines = FileInfo.RowCount
             End If
-            Dim getinfo As String = Nothing
-            Dim getcolumn As String = Nothing
-            Dim charColumn As String = Nothing
-            Dim getFname As String = Nothing
             Dim currRow As Integer = 1
             Dim currColumn As Integer = 1
             For currRow = 1 To maxLines
                 Dim r As DataRow = parseTable.NewRow()
                 For currColumn = 1 To FileInfo.ColumnCount
                     ' Empty cells become "" rather than null.
-                    If excelRange.Cells(currRow, currColumn).Value Is Nothing Then
+                    If excelSheet.Cells(currRow, currColumn).Value Is Nothing Then
                         r(currColumn - 1) = ""
-                        test = "no"
                     Else
-                        r(currColumn - 1) = excelRange.Cells(currRow, currColumn).Value
-                        test = "Yes"
+                        r(currColumn - 1) = excelSheet.Cells(currRow, currColumn).Value
                     End If
                     ' The row is added only after its last column is filled.
                     If currColumn = FileInfo.ColumnCount Then
@@ -155,15 +142,15 @@ Partial Public Class MainMenu
             Next currRow
             ' Close the workbook without saving and release the COM objects so the spreadsheet
             ' process can exit.
-            If Not excelFile2 Is Nothing Then
-                excelFile2.Close(False)
-                Marshal.ReleaseComObject(excelFile2)
-                excelFile2 = Nothing
+            If Not excelBook Is Nothing Then
+                excelBook.Close(False)
+                Marshal.ReleaseComObject(excelBook)
+                excelBook = Nothing
             End If
-            If Not excelFile Is Nothing Then
-                excelFile.Quit()
-                Marshal.ReleaseComObject(excelFile)
-                excelFile = Nothing
+            If Not excelApp Is Nothing Then
+                excelApp.Quit()
+                Marshal.ReleaseComObject(excelApp)
+                excelApp = Nothing
             End If
         End If
         ' The grid gets a copy, so changes made in the display do not reach the stored table.

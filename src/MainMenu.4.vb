@@ -13,13 +13,13 @@ Partial Public Class MainMenu
     ''' </summary>
     Sub DisplayParseLines(ByVal aFileName, ByVal delimVal, ByVal limitDisplay)
         Dim lineCount As Integer = 0
-        Dim readline As String()
+        Dim fields As String()
         Dim fileLine As String
         Dim rowIndex As Integer = 0
         Dim rowLimit As Integer
         Dim headerField As String = Nothing
         Dim parser As FileIO.TextFieldParser
-        Dim charAlpha As String = "yes"
+        Dim LineCheck As String = "yes"
         Dim temp_table As New DataTable
 
         ' rowLimit counts lines read, not rows added. In the text branches the header line and
@@ -84,7 +84,7 @@ Partial Public Class MainMenu
 
             While Not parser.EndOfData
                 Try 'place values from columns into appropriate spots in the temp_table
-                    readline = parser.ReadFields()
+                    fields = parser.ReadFields()
                     ' Field positions in FileInfo are 1-based, so counting starts at 1.
                     Dim counter As Integer = 1
                     Dim dateCellVal As String = Nothing
@@ -94,7 +94,7 @@ Partial Public Class MainMenu
                     ' Lines past rowLimit are still read until EndOfData but are not added. The
                     ' whole file is therefore parsed even for a 5-row preview.
                     If rowIndex < rowLimit Then
-                        For Each cellVal In readline
+                        For Each cellVal In fields
                             If (rowIndex = 0 And FileInfo.Header = "Yes") Then
                                 ' headerField starts as Nothing, and VB compares Nothing equal to
                                 ' "". So the first field is appended without a leading comma, and
@@ -228,32 +228,31 @@ Partial Public Class MainMenu
                     End If
                     While Not tabParser.EndOfData
                         Try
-                            readline = tabParser.ReadFields()
-                            Dim dateCellVal As String = Nothing
+                            fields = tabParser.ReadFields()
+                            Dim cellVal As String = Nothing
                             Dim cellIndex As Integer = 1
                             Dim dateVal As String = Nothing
                             Dim timeVal As String = Nothing
                             Dim facVal As String = Nothing
                             Dim countVal As String = Nothing
                             If rowIndex < rowLimit Then
-                                ' dateCellVal holds every field in turn here, not just the date.
-                                ' The role is chosen by cellIndex.
-                                For Each dateCellVal In readline
+                                ' The role of each field is chosen by cellIndex.
+                                For Each cellVal In fields
                                     If (rowIndex = 0 And FileInfo.Header = "Yes") Then
                                         If headerField <> "" Then
-                                            headerField = headerField + "," + dateCellVal
+                                            headerField = headerField + "," + cellVal
                                         Else
-                                            headerField = headerField + dateCellVal
+                                            headerField = headerField + cellVal
                                         End If
                                     Else
                                         If String.Equals(cellIndex.ToString, FileInfo.DatePosition) Then
-                                            dateVal = dateCellVal.ToString
+                                            dateVal = cellVal.ToString
                                         ElseIf String.Equals(cellIndex.ToString, FileInfo.TimePosition) Then
-                                            timeVal = dateCellVal.ToString
+                                            timeVal = cellVal.ToString
                                         ElseIf String.Equals(cellIndex.ToString, FileInfo.FacilityPosition) Then
-                                            facVal = dateCellVal.ToString
+                                            facVal = cellVal.ToString
                                         ElseIf String.Equals(cellIndex.ToString, FileInfo.CountPosition) Then
-                                            countVal = dateCellVal.ToString
+                                            countVal = cellVal.ToString
                                         End If
                                     End If
                                     cellIndex = cellIndex + 1
@@ -395,7 +394,7 @@ Partial Public Class MainMenu
                                 timeVal = Nothing
                                 facVal = Nothing
                                 countVal = Nothing
-                                charAlpha = "yes"
+                                LineCheck = "yes"
                                 For colCount = 1 To FileInfo.ColumnCount
                                     'if there are no characters in the dataset
                                     If (recCount = 1 And FileInfo.Header = "Yes") Then
@@ -405,10 +404,10 @@ Partial Public Class MainMenu
                                             headerField = headerField + CStr(oSheet.Cells(recCount, colCount).Value)
                                         End If
                                     Else
-                                        ' An empty cell in any column of the row sets charAlpha to
+                                        ' An empty cell in any column of the row sets LineCheck to
                                         ' "no", so the row is left out.
                                         If oSheet.Cells(recCount, colCount).Value Is Nothing Then
-                                            charAlpha = "no"
+                                            LineCheck = "no"
                                         Else
                                             If String.Equals(colCount.ToString, FileInfo.DatePosition) Then
                                                 ' The cell value is converted to String on assignment.
@@ -439,7 +438,7 @@ Partial Public Class MainMenu
                                     ' do nothing
                                 Else
                                     ' Rows with an empty cell are left out.
-                                    If charAlpha <> "no" Then
+                                    If LineCheck <> "no" Then
                                         If FileInfo.TimePosition <> "0" And FileInfo.TimePosition <> "none" And FileInfo.FacilityPosition <> "0" And FileInfo.FacilityPosition <> "none" And FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
                                             temp_table.Rows.Add(dateVal, timeVal, facVal, countVal)
                                         Else

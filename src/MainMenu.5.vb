@@ -31,7 +31,7 @@ Partial Public Class MainMenu
 
         'Create the data table that will be used to keep track of the records.
         Dim standardDataTable As New DataTable
-        Dim srm As StreamReader
+        Dim reader As StreamReader
         Dim lineValueStr, rowString As String
         ' Each preview listed the malformed lines it read; processing lists every one once.
         errsTable.Rows.Clear()
@@ -445,44 +445,42 @@ Partial Public Class MainMenu
                 standardReader.Close()
             End Using
         ElseIf FileInfo.Delimiter.Contains("Single") Then
-            srm = New StreamReader(FileInfo.FullFileName)
+            reader = New StreamReader(FileInfo.FullFileName)
             ' Only the first line of the file is read. Each tab-separated value on it becomes one
-            ' row holding only a Date.
-            rowString = srm.ReadLine
-            Dim delims As String() = Split(rowString, vbTab)
+            ' row holding only a Date. An empty file has no line and gives one empty value.
+            rowString = reader.ReadLine
+            Dim lineValues As String() = Split(rowString, vbTab)
             standardDataTable.Columns.Add("Date", GetType(String))
-            ' An empty file has no line and gives one empty value.
-            delims = Split(rowString, vbTab)
             ' lineCount is the number of values, so progress here moves per value rather than per
             ' line; 8 values move the bar 12.5 points each.
-            lineCount = delims.Count
+            lineCount = lineValues.Count
 
-            For Each lineValueStr In delims
+            For Each lineValueStr In lineValues
                 standardDataTable.Rows.Add(lineValueStr.ToString)
                 numRecords += 1
                 InputFileForm.prgProcess.Value = 100 * numRecords / (lineCount)
                 ' The check runs after the add, so the 40,001st value is added before the import
                 ' stops, with the file closed.
                 If numRecords > maxRecords Then
-                    srm.Close()
+                    reader.Close()
                     Throw New ApplicationException("Too many records. Maximum supported number is " & maxRecords & ".")
                 End If
             Next
 
-            srm.Close()
-            srm.Dispose()
-            srm = Nothing
+            reader.Close()
+            reader.Dispose()
+            reader = Nothing
 
         ElseIf FileInfo.Delimiter.Contains("Excel") Then
             ' Excel is started through late-bound COM, so it must be installed, and every member
             ' call below is resolved at run time.
-            Dim ExcelBook As Object = CreateObject("Excel.Application")
-            Dim objBooks As Object
-            Dim objSheets As Object
+            Dim excelApp As Object = CreateObject("Excel.Application")
+            Dim objBook As Object
+            Dim objSheet As Object
 
-            objBooks = ExcelBook.Workbooks.Open(aFileName)
+            objBook = excelApp.Workbooks.Open(aFileName)
             ' Only the first worksheet is read.
-            objSheets = objBooks.Worksheets(1)
+            objSheet = objBook.Worksheets(1)
 
             If Not FileInfo.TimePosition = "0" And Not FileInfo.TimePosition = "none" And Not FileInfo.FacilityPosition = "0" And Not FileInfo.FacilityPosition = "none" And Not FileInfo.CountPosition = "0" And Not FileInfo.CountPosition = "none" Then
                 standardDataTable.Columns.Add("Date", GetType(String))
@@ -533,57 +531,57 @@ Partial Public Class MainMenu
             Dim FacilityCol1 As String = Nothing
             Dim TimeCol1 As String = Nothing
             Dim CountCol1 As String = Nothing
-            ' colCounter walks sheet rows and rowCounter walks columns, because Cells takes (row,
-            ' column). The loops run to FileInfo.RowCount rows and FileInfo.ColumnCount columns.
-            Dim colCounter As Integer = 1
+            ' Cells takes (row, column). The loops run to FileInfo.RowCount rows and
+            ' FileInfo.ColumnCount columns.
             Dim rowCounter As Integer = 1
+            Dim colCounter As Integer = 1
 
             Try
-                For colCounter = 1 To totalNumberOfLines
+                For rowCounter = 1 To totalNumberOfLines
                     DateCol1 = Nothing
                     FacilityCol1 = Nothing
                     TimeCol1 = Nothing
                     CountCol1 = Nothing
                     LineCheck = "yes"
-                    For rowCounter = 1 To FileInfo.ColumnCount
-                        If (colCounter = 1) And (FileInfo.Header = "Yes") Then
+                    For colCounter = 1 To FileInfo.ColumnCount
+                        If (rowCounter = 1) And (FileInfo.Header = "Yes") Then
                             If Not headerString = "" Then
-                                headerString = headerString & "," & CStr(objSheets.Cells(colCounter, rowCounter).Value)
+                                headerString = headerString & "," & CStr(objSheet.Cells(rowCounter, colCounter).Value)
                             Else
-                                headerString = headerString & CStr(objSheets.Cells(colCounter, rowCounter).Value)
+                                headerString = headerString & CStr(objSheet.Cells(rowCounter, colCounter).Value)
                             End If
                         Else
                             ' An empty cell in any column sets LineCheck to "no", so the row is
                             ' skipped.
-                            If objSheets.Cells(colCounter, rowCounter).Value Is Nothing Then
+                            If objSheet.Cells(rowCounter, colCounter).Value Is Nothing Then
                                 LineCheck = "no"
                             Else
-                                If String.Equals(rowCounter.ToString, FileInfo.DatePosition) Then
+                                If String.Equals(colCounter.ToString, FileInfo.DatePosition) Then
                                     ' Date and Spatial Unit take the cell value through implicit
                                     ' conversion to String, so a numeric or date cell becomes its
                                     ' .NET text form under the current culture.
-                                    DateCol1 = objSheets.Cells(colCounter, rowCounter).Value
+                                    DateCol1 = objSheet.Cells(rowCounter, colCounter).Value
                                 Else
-                                    If String.Equals(rowCounter.ToString, FileInfo.TimePosition) Then
-                                        TimeCol1 = objSheets.Cells(colCounter, rowCounter).Value.ToString
+                                    If String.Equals(colCounter.ToString, FileInfo.TimePosition) Then
+                                        TimeCol1 = objSheet.Cells(rowCounter, colCounter).Value.ToString
                                         Try
                                             ' A numeric cell is read as a fraction of a day, so
                                             ' 0.5 becomes "12:00:00" and 1.25 becomes
                                             ' "1.06:00:00". A value that does not convert to a
                                             ' number keeps the text read above.
-                                            Dim time2 As TimeSpan = TimeSpan.FromDays(objSheets.Cells(colCounter, rowCounter).Value)
+                                            Dim time2 As TimeSpan = TimeSpan.FromDays(objSheet.Cells(rowCounter, colCounter).Value)
                                             TimeCol1 = time2.ToString
 
 
                                         Catch ex As Exception
-                                            TimeCol1 = objSheets.Cells(colCounter, rowCounter).Value.ToString
+                                            TimeCol1 = objSheet.Cells(rowCounter, colCounter).Value.ToString
                                         End Try
                                     Else
-                                        If String.Equals(rowCounter.ToString, FileInfo.FacilityPosition) Then
-                                            FacilityCol1 = objSheets.Cells(colCounter, rowCounter).Value
+                                        If String.Equals(colCounter.ToString, FileInfo.FacilityPosition) Then
+                                            FacilityCol1 = objSheet.Cells(rowCounter, colCounter).Value
                                         Else
-                                            If String.Equals(rowCounter.ToString, FileInfo.CountPosition) Then
-                                                CountCol1 = objSheets.Cells(colCounter, rowCounter).Value
+                                            If String.Equals(colCounter.ToString, FileInfo.CountPosition) Then
+                                                CountCol1 = objSheet.Cells(rowCounter, colCounter).Value
                                             End If
                                         End If
                                     End If
@@ -594,7 +592,7 @@ Partial Public Class MainMenu
 
                     ' The first sheet row is the header only when FileInfo.Header is "Yes";
                     ' otherwise it is read as data.
-                    If (colCounter = 1) And (FileInfo.Header = "Yes") Then
+                    If (rowCounter = 1) And (FileInfo.Header = "Yes") Then
                     Else
                         If Not LineCheck = "no" Then
                             If Not FileInfo.TimePosition = "0" And Not FileInfo.TimePosition = "none" And Not FileInfo.FacilityPosition = "0" And Not FileInfo.FacilityPosition = "none" And Not FileInfo.CountPosition = "0" And Not FileInfo.CountPosition = "none" Then
@@ -683,15 +681,15 @@ Partial Public Class MainMenu
                 ' This runs on success and after every caught error. Close(False) discards changes
                 ' without a prompt, and Quit followed by ReleaseComObject ends the Excel instance.
                 ' Without these calls, an Excel process stays running after each import.
-                If (Not objBooks Is Nothing) Then
-                    objBooks.Close(False)
-                    System.Runtime.InteropServices.Marshal.ReleaseComObject(objBooks)
-                    objBooks = Nothing
+                If (Not objBook Is Nothing) Then
+                    objBook.Close(False)
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(objBook)
+                    objBook = Nothing
                 End If
-                If (Not ExcelBook Is Nothing) Then
-                    ExcelBook.Quit()
-                    System.Runtime.InteropServices.Marshal.ReleaseComObject(ExcelBook)
-                    ExcelBook = Nothing
+                If (Not excelApp Is Nothing) Then
+                    excelApp.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(excelApp)
+                    excelApp = Nothing
                 End If
             End Try
 

@@ -74,7 +74,7 @@ Public Class Report
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
-        Dim cnStr As String
+        Dim folderPath As String
         Dim fac As String
         Dim cntStr As String
         Dim spec As String
@@ -95,7 +95,7 @@ Public Class Report
         ' fetch facility parameters
         Dim cmdFac As String
         cmdFac = "select perc, stdDev, minRecurr, thresh from threshFacs where fac = @fac"
-        Dim Cmd1 As SqlCeCommand
+        Dim cmdFacParams As SqlCeCommand
 
         Dim cmdAlrmDates As String
         cmdAlrmDates = "select alrmDate from rtpDateFacs where fac = @fac order by alrmDate asc"
@@ -129,13 +129,13 @@ Public Class Report
         End If
 
         ' The chosen folder is the base path, and each file name is appended after a "\".
-        cnStr = FolderBrowserDialog1.SelectedPath.ToString
+        folderPath = FolderBrowserDialog1.SelectedPath.ToString
         Dim reportOutput As String = ""
 
         ' fetch facility counts
         RdTFC = getDBReader(cmdTFCount, cn)
         RdTFC.Read()
-        Cmd1 = getStringParamCmd(cmdFac, cn, "@fac")
+        cmdFacParams = getStringParamCmd(cmdFac, cn, "@fac")
         cmdAlrmDate = getStringParamCmd(cmdAlrmDates, cn, "@fac")
         ' This count decides the file naming and is also the number given in the status message.
         cntStr = CStr(RdTFC.Item("cnt"))
@@ -144,7 +144,7 @@ Public Class Report
         Dim fi As FileInfo
         Dim urlFac As String
         Dim sw As StreamWriter = Nothing
-        Dim RdOb1 As SqlCeDataReader = Nothing
+        Dim RdFacParams As SqlCeDataReader = Nothing
 
         Try
 
@@ -159,9 +159,9 @@ Public Class Report
                 ' A count of 1 gives a single file with no unit name in it. Any other count puts
                 ' each encoded unit into its own file name.
                 If CInt(cntStr) = 1 Then
-                    fullStr = cnStr & "\TAT Results." & spec & ".csv"
+                    fullStr = folderPath & "\TAT Results." & spec & ".csv"
                 Else
-                    fullStr = cnStr & "\TAT Results-Spatial Unit [" & urlFac & "]." & spec & ".csv"
+                    fullStr = folderPath & "\TAT Results-Spatial Unit [" & urlFac & "]." & spec & ".csv"
                 End If
 
                 ' create the file
@@ -169,11 +169,11 @@ Public Class Report
                 sw = File.CreateText(fullStr)
 
                 ' write out the threshold parameter info
-                Cmd1.Parameters.Item("@fac").Value = fac
-                RdOb1 = Cmd1.ExecuteReader
+                cmdFacParams.Parameters.Item("@fac").Value = fac
+                RdFacParams = cmdFacParams.ExecuteReader
                 ' The row is read without checking; fac came from threshFacs, so a matching row is
                 ' expected.
-                RdOb1.Read()
+                RdFacParams.Read()
                 sw.WriteLine("File," & fi.FullFileName)
                 sw.WriteLine("Algorithm," & MainAlarm.anlyTypeForm.cmbReset.SelectedItem)
                 sw.WriteLine("Scan Window," & MainAlarm.anlyTypeForm.cmbScan.SelectedItem)
@@ -181,10 +181,10 @@ Public Class Report
                 sw.WriteLine("Time Column," & fi.TimePosition)
                 sw.WriteLine("Spatial Unit Column," & fi.FacilityPosition)
                 sw.WriteLine("Count Column," & fi.CountPosition)
-                sw.WriteLine("Percentile," & RdOb1.Item("perc"))
-                sw.WriteLine("Standard Deviation," & RdOb1.Item("stdDev"))
-                sw.WriteLine("Average Recurrence Interval (days)," & RdOb1.Item("minRecurr"))
-                sw.WriteLine("Threshold," & RdOb1.Item("thresh"))
+                sw.WriteLine("Percentile," & RdFacParams.Item("perc"))
+                sw.WriteLine("Standard Deviation," & RdFacParams.Item("stdDev"))
+                sw.WriteLine("Average Recurrence Interval (days)," & RdFacParams.Item("minRecurr"))
+                sw.WriteLine("Threshold," & RdFacParams.Item("thresh"))
 
                 ' label the file output area
                 sw.WriteLine("## Alarm dates follow sorted first to last")
@@ -203,7 +203,7 @@ Public Class Report
                 ' them again.
                 sw.Close()
                 RdAlrmDate.Close()
-                RdOb1.Close()
+                RdFacParams.Close()
 
                 ' advance to next facility
             Loop
@@ -214,13 +214,13 @@ Public Class Report
             cn.Close()
 
             txtFileStatus.Text = cntStr & " Files successfully created."
-            txtFileLocation.Text = cnStr
+            txtFileLocation.Text = folderPath
 
         Catch ex As Exception
             ' handle save fail
             MyMsgBox("There was a problem saving the output file: " & ex.Message.ToString())
             txtFileStatus.Text = "There was a problem saving the output file: " & ex.Message.ToString
-            txtFileLocation.Text = cnStr
+            txtFileLocation.Text = folderPath
             MainAlarm.allChkCheckEnable()
             Exit Sub
 
@@ -228,7 +228,7 @@ Public Class Report
             ' These were also closed on the success path, so Close may run twice here. After a
             ' failure they close the unit's file and readers.
             If sw IsNot Nothing Then sw.Close()
-            If RdOb1 IsNot Nothing Then RdOb1.Close()
+            If RdFacParams IsNot Nothing Then RdFacParams.Close()
             If RdAlrmDate IsNot Nothing Then RdAlrmDate.Close()
             RdTFC.Close()
             RdThreshFac.Close()

@@ -114,11 +114,11 @@ Public Class Thresh
         Dim varValue As String
         Dim varFac As String = lblOutFacName.Text
         Dim ctacAdapt As New AlarmThreshDataSet2TableAdapters.calcThreshFacsTableAdapter 'should be threshFacsTa
-        Dim ctacDate As AlarmThreshDataSet2.calcThreshFacsDataTable = ctacAdapt.GetData
-        Dim varx As Object = AlrmStats.getMaxThresh(varFac, ctacDate)
+        Dim ctacData As AlarmThreshDataSet2.calcThreshFacsDataTable = ctacAdapt.GetData
+        Dim maxThresh As Object = AlrmStats.getMaxThresh(varFac, ctacData)
 
         'gets number and enforces boundaries
-        varValue = AnlyUtil.handleTxtBoxBoundaries(varx, Me.txtBThresh)
+        varValue = AnlyUtil.handleTxtBoxBoundaries(maxThresh, Me.txtBThresh)
         ' The text could not be used as a number, so nothing is recalculated and the guard is
         ' released here because finishUp is skipped.
         If (varValue = "NaN") Then
