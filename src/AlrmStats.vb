@@ -496,7 +496,7 @@ jump1:
         Dim counter As Integer = tb.Select("thresh=" & pThresh & " and fac='" & Replace(pfac, "'", "''") & "'").Count
         mythreshfac = DirectCast(tb.NewRow, AlarmThreshDataSet2.calcThreshFacsRow)
         ' With no match, the result is a detached zeroed row that is never added to tb.
-        If CInt(counter) = 0 Then
+        If counter = 0 Then
             mythreshfac.perc = 0
             mythreshfac.perc1 = 0
             mythreshfac.thresh = 0

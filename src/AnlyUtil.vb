@@ -51,7 +51,7 @@ Public Class AnlyUtil
     Public Shared Function getStrScalar(ByVal sqlstr As String, ByVal pName As String)
         Dim conn As SqlCeConnection = getOpenConn()
         Dim theScalar As String = ""
-        Dim dataReader As SqlCeDataReader = CType(getDBReader(sqlstr, conn), SqlCeDataReader)
+        Dim dataReader As SqlCeDataReader = getDBReader(sqlstr, conn)
         Try
 
 
@@ -95,7 +95,7 @@ Public Class AnlyUtil
         Dim theScalar As Double
         Dim conn As SqlCeConnection = getOpenConn()
 
-        Dim dataReader As SqlCeDataReader = CType(getDBReader(sqlstr, conn), SqlCeDataReader)
+        Dim dataReader As SqlCeDataReader = getDBReader(sqlstr, conn)
         Try
 
 
@@ -442,7 +442,7 @@ Public Class AnlyUtil
         Dim SampleInputDir As New DirectoryInfo(Application.StartupPath & "\SampleData")
         Dim InputDir As New DirectoryInfo(Application.StartupPath & "\Data")
         Dim SampleOutputDir As New DirectoryInfo(Application.StartupPath & "\Reports")
-        Dim DestBaseDir As New DirectoryInfo(CType(getDefaultsDir(), String))
+        Dim DestBaseDir As New DirectoryInfo(getDefaultsDir())
         ' Only the sample folder is emptied first. Data and Reports keep extra files, and
         ' same-named files are overwritten.
         overWriteDir(SampleInputDir, DestBaseDir, True)

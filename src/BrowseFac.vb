@@ -30,7 +30,6 @@ Public Class BrowseFac
         ' The borderless info box takes the form's colour so it reads as plain text.
         Me.txtInfoBox.BackColor = Me.BackColor
         Me.uxHelpControllName.Visible = False
-        Me.uxHelpControllName.Visible = False
 
 
     End Sub
@@ -58,7 +57,7 @@ Public Class BrowseFac
 
     
     Private Sub lblClickHandler(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxSpatialThreshLabel.Click, lblAlarms.Click
-        setDesc(CType(sender.Name, String))
+        setDesc(sender.Name)
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnClose.Click
@@ -94,7 +93,7 @@ Public Class BrowseFac
     End Sub
 
     Private Sub Ctl_HelpRequested(ByVal sender As Object, ByVal hlpevent As System.Windows.Forms.HelpEventArgs) Handles uxAlarmCount.HelpRequested, ThreshFacsDataGridView.HelpRequested, RtpDateFacsDataGridView.HelpRequested, lblAlarms.HelpRequested, uxSpatialThreshLabel.HelpRequested
-        setDesc(CType(sender.Name, String))
+        setDesc(sender.Name)
     End Sub
 
     'populate the dictionary to correlate between nxt ctrl and the help control that should be displayed
@@ -114,12 +113,12 @@ Public Class BrowseFac
         'OK,in this form I will use the help text set in the designer file for the standard tool tips.
         'For the info section, we want to reuse these standard help strings, but also want to provide a useful description
         'I need to hook up all of the item here 
-        Me.RtpDateFacsDataGridView.AccessibleDescription = CStr(AnlyUtil.getHelpStr("lblAlarms"))
+        Me.RtpDateFacsDataGridView.AccessibleDescription = AnlyUtil.getHelpStr("lblAlarms")
         ' Each control reuses the help string of the label it maps to in nxtCtlDict.
-        Me.ThreshFacsDataGridView.AccessibleDescription = CStr(AnlyUtil.getHelpStr("uxSpatialThreshLabel"))
-        Me.lblAlarms.AccessibleDescription = CStr(AnlyUtil.getHelpStr("lblAlarms"))
-        Me.uxAlarmCount.AccessibleDescription = CStr(AnlyUtil.getHelpStr("lblAlarms"))
-        Me.uxSpatialThreshLabel.AccessibleDescription = CStr(AnlyUtil.getHelpStr("uxSpatialThreshLabel"))
+        Me.ThreshFacsDataGridView.AccessibleDescription = AnlyUtil.getHelpStr("uxSpatialThreshLabel")
+        Me.lblAlarms.AccessibleDescription = AnlyUtil.getHelpStr("lblAlarms")
+        Me.uxAlarmCount.AccessibleDescription = AnlyUtil.getHelpStr("lblAlarms")
+        Me.uxSpatialThreshLabel.AccessibleDescription = AnlyUtil.getHelpStr("uxSpatialThreshLabel")
     End Sub
 
     

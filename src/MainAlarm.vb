@@ -162,7 +162,7 @@ Public Class MainAlarm
     ''' </summary>
     Public Sub allChkCheckEnable()
 
-        chkGather.Checked = CBool(hasContent("alrmDateFacs"))
+        chkGather.Checked = hasContent("alrmDateFacs")
         chkGather.Enabled = True
         ' An unselected combo (SelectedIndex -1) gives Nothing, which VB compares equal to "", so
         ' the step counts as unfinished.

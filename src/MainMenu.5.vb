@@ -42,7 +42,7 @@ Partial Public Class MainMenu
         If FileInfo.Delimiter.Contains("Comma") Then
             ' Only this branch reads aFileName through ParseFile with delimVal. The tab and
             ' single-line branches open FileInfo.FullFileName instead.
-            Dim standardReader As TextFieldParser = ParseFile((aFileName), (delimVal), True)
+            Dim standardReader As TextFieldParser = ParseFile(aFileName, delimVal, True)
             ' Positions are 1-based column numbers held as strings, and "0" and "none" both mean
             ' the file has no such column. This chain and the one that adds rows must test the
             ' combinations in the same order, or values land under the wrong column.

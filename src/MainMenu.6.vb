@@ -70,11 +70,11 @@ Partial Public Class MainMenu
                 InputFileForm.prgProcess.Value = (100 * rowNum / totNumRows)
             Next dr
             'Note that the "Time" column is no longer necessary, so: remove it
-            dTable.Columns.Remove(("Time"))
+            dTable.Columns.Remove("Time")
             ' Time is removed once, after every row above has read its "time" value. Count is
             ' removed only when a count column was chosen.
             If FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
-                dTable.Columns.Remove(("Count"))
+                dTable.Columns.Remove("Count")
             End If
         Else
             For Each dr As DataRow In dTable.Rows
@@ -107,7 +107,7 @@ Partial Public Class MainMenu
                 InputFileForm.prgProcess.Value = (100 * rowNum / totNumRows)
             Next dr
             If FileInfo.CountPosition <> "0" And FileInfo.CountPosition <> "none" Then
-                dTable.Columns.Remove(("Count"))
+                dTable.Columns.Remove("Count")
             End If
         End If
     End Sub

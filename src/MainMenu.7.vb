@@ -23,16 +23,16 @@ Partial Public Class MainMenu
 
 
         ' Add any initialization after the InitializeComponent() call.
-        Me.FileContentsLabel.AccessibleDescription = CType(getHelpStr("FileContentsLabel"), String)
-        Me.ImpFileLabel.AccessibleDescription = CType(getHelpStr("ImpFileLabel"), String)
+        Me.FileContentsLabel.AccessibleDescription = getHelpStr("FileContentsLabel")
+        Me.ImpFileLabel.AccessibleDescription = getHelpStr("ImpFileLabel")
         ' Uses the label's key on purpose, so the box and its label read the same help.
-        Me.ImportFile.AccessibleDescription = CType(getHelpStr("ImpFileLabel"), String)
+        Me.ImportFile.AccessibleDescription = getHelpStr("ImpFileLabel")
 
-        Me.chkSamples.AccessibleDescription = CType(getHelpStr("chkSamples"), String)
+        Me.chkSamples.AccessibleDescription = getHelpStr("chkSamples")
 
         ' The grid has no help key of its own and shares the error label's text.
-        Me.dataErrs.AccessibleDescription = CType(getHelpStr("lblErrs"), String)
-        Me.lblErrs.AccessibleDescription = CType(getHelpStr("lblErrs"), String)
-        Me.parseDisplay.AccessibleDescription = CType(getHelpStr("FileContentsLabel"), String)
+        Me.dataErrs.AccessibleDescription = getHelpStr("lblErrs")
+        Me.lblErrs.AccessibleDescription = getHelpStr("lblErrs")
+        Me.parseDisplay.AccessibleDescription = getHelpStr("FileContentsLabel")
     End Sub
 End Class

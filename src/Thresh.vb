@@ -80,18 +80,16 @@ Public Class Thresh
         Dim Acnt As Integer
         Dim varCalc As String
         Dim myFac As String
-        Dim myThreshFacs As List(Of TextBox)
 
         Dim calcText As New List(Of TextBox)
         calcText.Add(Me.txtBThresh)
         calcText.Add(Me.txtBPerc)
         calcText.Add(Me.txtBStdDev)
         calcText.Add(Me.txtBRecurrence)
-        myThreshFacs = calcText
 
         myFac = lblOutFacName.Text
 
-        AnlyUtil.calcValues(myFac, currbox, myThreshFacs)
+        AnlyUtil.calcValues(myFac, currbox, calcText)
 
         'Alarm count
         varCalc = "select count(*) as cnt from rtpDateFacs where fac='" + Replace(Me.lblOutFacName.Text, "'", "''") + "'"
