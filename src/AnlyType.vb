@@ -1,6 +1,6 @@
 Public Class AnlyType
 
-    Private Sub Gather_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub AnlyType_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
     End Sub
 
@@ -8,10 +8,7 @@ Public Class AnlyType
 
     End Sub
 
-    ''' <summary>
-    ''' The Handles clause ties this to cmbReset; the method name does not pick the control.
-    ''' </summary>
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbReset.SelectedIndexChanged
+    Private Sub cmbReset_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbReset.SelectedIndexChanged
         MainAlarm.allChkCheckEnable()
     End Sub
 

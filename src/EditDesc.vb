@@ -9,7 +9,7 @@ Public Class EditDesc
 
     End Sub
 
-    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub EditDesc_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Replaces rows, since ClearBeforeFill is set.
         Me.GuiDescsTableAdapter.Fill(Me.AlarmThreshDataSet2.guiDescs)
 

@@ -8,7 +8,7 @@ Public Class Report
 
     Private nxtCtlDict As Dictionary(Of String, String)
 
-    Private Sub Gather_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Report_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The tables are filled before the form shows, because the bound label and description box
         ' read from them.
         Me.UserChoicesTableAdapter.Fill(Me.AlarmThreshDataSet2.UserChoices)

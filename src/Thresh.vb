@@ -44,7 +44,7 @@ Public Class Thresh
         Me.ScanDynDetails.Text = ScanWind + " Days, " + ResetType
     End Sub
 
-    Private Sub Gather_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Thresh_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.UserChoicesTableAdapter.Fill(Me.AlarmThreshDataSet2.UserChoices)
         Me.RtpDateFacsTableAdapter.Fill(Me.AlarmThreshDataSet2.rtpDateFacs)
         Me.GuiDescsTableAdapter.Fill(Me.AlarmThreshDataSet2.guiDescs)

@@ -1,6 +1,6 @@
 Public Class WorkTemplate
 
-    Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles tplHeader.Click
+    Private Sub tplHeader_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles tplHeader.Click
 
     End Sub
 

@@ -7,7 +7,7 @@ Public Class tstAnlyUtil
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnfillPercs.Click
+    Private Sub btnfillPercs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnfillPercs.Click
 
     End Sub
 
