@@ -477,7 +477,6 @@ jump1:
     Shared Function getminMatchThresh(ByVal pfac As String, ByVal pmaxThreshDefault As Integer, ByVal pThresh As Integer, ByVal tb As AlarmThreshDataSet2.calcThreshFacsDataTable)
         Dim myrow As AlarmThreshDataSet2.calcThreshFacsRow
 
-        Dim threshes = tb.Select(Function(x) x.thresh)
         Dim myThreshes = (From mythreshfac In tb Where (mythreshfac.thresh >= pThresh And mythreshfac.fac = pfac) Select (mythreshfac.thresh))
         Dim smallestThresh As Integer = myThreshes.DefaultIfEmpty(pmaxThreshDefault).Min
 

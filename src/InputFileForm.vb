@@ -92,10 +92,6 @@ Public Class InputFileForm
             ' tell which.
             Me.Close()
             AnlyUtil.clearTable("rtpDateFacs")
-            Dim facInt As Integer = 0
-            If IsNumeric(MainMenu.FileInfo.FacilityPosition) Then
-                facInt = CInt(MainMenu.FileInfo.FacilityPosition)
-            End If
             MainAlarm.allChkCheckEnable()
         End If
     End Sub

@@ -148,7 +148,6 @@ Partial Public Class MainMenu
     ''' <param name="hasFac">True when the input has a spatial unit column.</param>
     ''' <param name="parseTable">The parsed input rows.</param>
     Public Sub updateAlrmDateFacs(hasFac As Boolean, parseTable As DataTable)
-        Dim intReturn As Integer
         'Clear out updateAlrmDateFacs to recalc:
         clearTable("alrmDateFacs")
 
@@ -189,7 +188,6 @@ Partial Public Class MainMenu
                     command.ExecuteNonQuery()
                 End If
             Next
-            intReturn = 1
         End If
 
     End Sub

@@ -112,20 +112,19 @@ Partial Public Class MainMenu
         End If
     End Sub
     Public Function GetRowCount(ByVal aFileName, ByVal delim)
-        Dim byteBuff(32768) As Char
+        Dim charBuff(32768) As Char
         Dim aLine As String
         Dim fields() As String
         Dim aReader As New StreamReader(aFileName.ToString)
         Dim field As String
         Dim numFields As Integer = 0
-        Dim aRowCount As Integer
         Dim aTextLine As String = ""
         Dim objExcel As Object
         Dim objWorkbook As Object
         Dim objWorksheet As Object
         Dim colCount, rowCount As Integer
         Dim iCount As Integer = 0
-        Dim maxRowCount As Integer
+        Dim charsRead As Integer
 
         'If an Excel file, work on that right now.
 
@@ -183,7 +182,6 @@ Partial Public Class MainMenu
             ElseIf FileInfo.Delimiter = "Single Line" Then
                 aTextLine = aReader.ReadLine
                 fields = aTextLine.Split(vbTab)
-                aRowCount = fields.Count
                 For Each field In fields
                     numFields += 1
                 Next
@@ -197,14 +195,14 @@ Partial Public Class MainMenu
             readFile = System.IO.File.OpenText(aFileName)
             ' Line feeds are counted in 32768-character chunks instead of whole lines, so the file
             ' is never held in memory at once.
-            maxRowCount = readFile.Read(byteBuff, 0, byteBuff.Length)
-            Do While maxRowCount > 0
-                For iCount = 0 To maxRowCount - 1
-                    If byteBuff(iCount) = vbLf Then
+            charsRead = readFile.Read(charBuff, 0, charBuff.Length)
+            Do While charsRead > 0
+                For iCount = 0 To charsRead - 1
+                    If charBuff(iCount) = vbLf Then
                         rowCount += 1
                     End If
                 Next iCount
-                maxRowCount = readFile.Read(byteBuff, 0, byteBuff.Length)
+                charsRead = readFile.Read(charBuff, 0, charBuff.Length)
             Loop
             readFile.Close()
             readFile = Nothing
@@ -212,7 +210,7 @@ Partial Public Class MainMenu
             ' final character. A last line with no trailing line feed still counts as a row: "a"
             ' LF "b" has one line feed and gives 2, and "a" LF "b" LF also gives 2. An empty file
             ' gives 0.
-            If iCount > 0 AndAlso byteBuff(iCount - 1) <> vbLf Then
+            If iCount > 0 AndAlso charBuff(iCount - 1) <> vbLf Then
                 rowCount += 1
             End If
             If rowCount Mod 10 = 0 Then
@@ -297,7 +295,6 @@ Partial Public Class MainMenu
         'when processing the current input file, and records it in the FileInfo class
         'and on the input file preview form.
         Dim delVal As String = ""
-        Dim fil As String = ""
         ' Lowercasing lets ".CSV" and ".XLSX" match. Any extension that is not csv or xls and does
         ' not contain "tab" falls back to Comma.
         fileExt = fileExt.ToLower
@@ -306,11 +303,9 @@ Partial Public Class MainMenu
         End If
         If fileExt.Contains("csv") Then
             delVal = ","
-            fil = "Comma"
             InputFileForm.DelimterDropDown.SelectedItem = "Comma"
             FileInfo.Delimiter = "Comma"
         ElseIf fileExt.Contains("xls") Or fileExt.Contains("xlsx") Then
-            fil = "Excel"
             InputFileForm.DelimterDropDown.SelectedItem = "Excel"
             FileInfo.Delimiter = "Excel"
             delVal = ","
@@ -321,7 +316,6 @@ Partial Public Class MainMenu
                 delVal = "vbTab"
             Else
                 delVal = ","
-                fil = "Comma"
                 InputFileForm.DelimterDropDown.SelectedItem = "Comma"
                 FileInfo.Delimiter = "Comma"
                 Return delVal
@@ -472,23 +466,20 @@ Partial Public Class MainMenu
     End Sub
 
     Public Sub ProcessFile()
-        Dim totalLines As Integer = 0
         Dim objReader As StreamReader
-        Dim defaultDateColumn As String
-        Dim countOfCharInLine As Integer = 0
+        Dim fieldCount As Integer = 0
         objReader = New StreamReader(FileInfo.FullFileName)
         Dim TextLine As String
-        Dim thisDir() As String
+        Dim lineFields() As String
         If Not objReader Is Nothing Then
             TextLine = objReader.ReadLine() 'Read the first line of data (may contain hdrs).
-            thisDir = Split(TextLine, vbTab)
+            lineFields = Split(TextLine, vbTab)
             'set the count of delimiters= number of columns
-            countOfCharInLine = thisDir.Count
+            fieldCount = lineFields.Count
             objReader.Close()
             objReader.Dispose()
             TextLine = Nothing
         End If
-        defaultDateColumn = ""
 
         'We do the work of putting the import data in memory (after we verify and possibly clean it up.)
         Try
