@@ -201,7 +201,7 @@ Public Class AlrmStats
         Dim startx As Integer
         Dim finalAlrmList As New List(Of Date)
         Dim alrmDate, winEndDate As Date
-        Dim alrmnum, lastAlarmNum, allbyword As Integer
+        Dim alrmnum, lastAlarmNum, levelAlarmed As Integer
         Dim CurrAlarmDate As Date = #1/1/1901 1:00:00 AM#  'initialize this a very old date so it doesn't exist in any alarm list
         ' mydates must be ascending and non-empty; indexing an empty list throws.
         Dim winFirstDate As Date = mydates(0)
@@ -209,15 +209,15 @@ Public Class AlrmStats
         winEndDate = mydates(mydates.Count - 1)
         alrmnum = 0
         lastAlarmNum = 0
-        allbyword = 0
-        For worx As Integer = 0 To mydates.Count - 1
-            Dim smint, smfound As Integer
-            alrmDate = mydates(worx)
-            smint = 0
+        levelAlarmed = 0
+        For curIdx As Integer = 0 To mydates.Count - 1
+            Dim winCount, smfound As Integer
+            alrmDate = mydates(curIdx)
+            winCount = 0
             smfound = 0
 
             If alrmDate < winFirstDate Then
-                GoTo jump1
+                GoTo countDone
             ElseIf alrmDate > winEndDate Then
                 Exit For
             End If
@@ -230,10 +230,10 @@ Public Class AlrmStats
             winStartDate = winStartDate.AddSeconds(1) 'add one second to get the thresh/threshrange window to start the next day
             alrmnum = 0
             ' This scans from the last index known to be before the window. With ascending dates,
-            ' the first event inside the window ends the scan, and worx - x + 1 is the count of
+            ' the first event inside the window ends the scan, and curIdx - x + 1 is the count of
             ' events from there through the current one. If the first event reached is later than
             ' alrmDate, or the current event is before the first date, the count stays 0.
-            For x = startx To worx
+            For x = startx To curIdx
                 If mydates(x) < winFirstDate Then
                     Continue For
                 ElseIf mydates(x) < winStartDate Then
@@ -243,15 +243,15 @@ Public Class AlrmStats
                     If smfound > 0 Then
                         Continue For
                     Else
-                        smint = worx - x + 1
-                        GoTo jump1
+                        winCount = curIdx - x + 1
+                        GoTo countDone
                     End If
                 Else
-                    GoTo jump1
+                    GoTo countDone
                 End If
             Next
-jump1:
-            alrmnum = smint
+countDone:
+            alrmnum = winCount
 
             ' Continuous raises one alarm each time the count reaches or passes thresh from below.
             ' It does not alarm again until the count falls below thresh. Example: thresh = 3 and
@@ -259,15 +259,15 @@ jump1:
             If algo = "Continuous" Then
 
                 If alrmnum < thresh Then
-                    allbyword = 0
+                    levelAlarmed = 0
                 End If
-                'if alrmnum = thresh and ((last count for that window is not equal to count (allbycount = 0) or the last number of alarms did not reach thresh (allbycount < thresh) ) then start the alarm
-                If alrmnum = thresh And (allbyword <> 1 Or lastAlarmNum < thresh) Then
-                    allbyword = 1 'dont put any more alarms for this level
+                'if alrmnum = thresh and ((last count for that window is not equal to count (levelAlarmed = 0) or the last number of alarms did not reach thresh (lastAlarmNum < thresh) ) then start the alarm
+                If alrmnum = thresh And (levelAlarmed <> 1 Or lastAlarmNum < thresh) Then
+                    levelAlarmed = 1 'dont put any more alarms for this level
                     finalAlrmList.Add(alrmDate)
                 End If
                 If alrmnum > thresh Then
-                    allbyword = 1 'dont put any more alarms for this level
+                    levelAlarmed = 1 'dont put any more alarms for this level
                     If lastAlarmNum < thresh Then
                         finalAlrmList.Add(alrmDate)
                     End If
@@ -279,7 +279,7 @@ jump1:
                 If alrmnum >= thresh Then
                     finalAlrmList.Add(alrmDate)
                     CurrAlarmDate = alrmDate
-                    startx = worx + 1 'count should start at the current point in startindex
+                    startx = curIdx + 1 'count should start at the current point in startindex
                 End If
             End If
             lastAlarmNum = alrmnum
